@@ -1,0 +1,18 @@
+Namespace My
+    Public Module LongEvent
+        Public Editing As InternalPart
+        Public Pickup As KindOffset
+        Public Empty As ItemImplPrinter
+        Public Column As SchOperatorCollection
+        Public Connections As Boolean = False
+        Public Level As Boolean = False
+        ''' <summary>
+        ''' -10 means no keep-count has been chosen yet. Try skips all deletion while Sync holds it.
+        ''' </summary>
+        Public Sync As Short = -10
+        ''' <summary>
+        ''' The regex is compiled once per process and shared by every caller.
+        ''' </summary>
+        Public Bkgd As New System.Text.RegularExpressions.Regex(TransformTypeCng.Body, System.Text.RegularExpressions.RegexOptions.IgnoreCase Or System.Text.RegularExpressions.RegexOptions.Compiled)
+    End Module
+End Namespace

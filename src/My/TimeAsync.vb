@@ -1,0 +1,8 @@
+Namespace My
+
+    ''' <summary>
+    ''' Has no members, so an instance carries no state or behaviour.
+    ''' </summary>
+    Public Class TimeAsync
+    End Class
+End Namespace

@@ -1,0 +1,67 @@
+Namespace Restore_Point_Creator.SystemRestorePointCreator.Functions
+
+    Partial Public Class EntrySync
+        Inherits Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase
+
+        ''' <summary>
+        ''' The path is built from the executable's own folder, so it does not depend on the working
+        ''' directory.
+        ''' </summary>
+        Public Dtm As String = IO.Path.Combine(New IO.FileInfo(Process.GetCurrentProcess().MainModule.FileName).DirectoryName, FormatsUri.Connect)
+
+        Public Noseek As ComparerControlStage
+
+        ''' <summary>
+        ''' Has the AssemblyResolve handler signature. It serves the two named assemblies from bytes
+        ''' stored in resources. Returning Nothing lets resolution of any other assembly fail as it
+        ''' normally would.
+        ''' </summary>
+        Public Function Max(ByVal value As Object, ByVal context As ResolveEventArgs) As Reflection.Assembly
+            Dim requested As Reflection.AssemblyName = New Reflection.AssemblyName(context.Name)
+            Dim data As Byte()
+            If requested.Name = ThumbString.Shadow Then
+                data = CType(My.Search.Bitmap.GetObject(ThumbString.Shadow, My.Search.Collection), Byte())
+                Return Reflection.Assembly.Load(data)
+            ElseIf requested.Name = ResultEventTab.Callback Then
+                data = CType(My.Search.Bitmap.GetObject(BoxQueryGet.Perf, My.Search.Collection), Byte())
+                Return Reflection.Assembly.Load(data)
+            End If
+            Return Nothing
+        End Function
+
+        Public Sub Type()
+            ' StreamWriter truncates an existing file, so the file only ever holds the latest
+            ' timestamp, in current-culture format.
+            Dim writer As IO.StreamWriter = New IO.StreamWriter(AuthenticationEncoderAddress.Faggregatable)
+            writer.Write(Now.ToString())
+            writer.Close()
+            writer.Dispose()
+        End Sub
+
+        Public Sub Code(ByVal value As Object, ByVal name As ApplicationServices.UnhandledExceptionEventArgs) Handles Me.UnhandledException
+            ' The exception message is passed as both of the first two arguments.
+            GridBrushSoap.Executable(name.Exception.Message, name.Exception.Message, name.Exception.GetType())
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
+        Public Sub New()
+            MyBase.New(Global.Microsoft.VisualBasic.ApplicationServices.AuthenticationMode.Windows)
+            ' More than one copy of the program may run at the same time.
+            Me.IsSingleInstance = False
+            Me.EnableVisualStyles = True
+            Me.SaveMySettingsOnExit = True
+            Me.ShutDownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
+        Protected Overrides Sub OnCreateMainForm()
+            Me.MainForm = My.Forms.MibControlHandler
+        End Sub
+
+        Public Sub [GetType]()
+            [Get](True, Operation.Cms)
+        End Sub
+
+    End Class
+
+End Namespace

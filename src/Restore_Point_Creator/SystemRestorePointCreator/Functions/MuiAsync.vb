@@ -1,0 +1,42 @@
+Imports System.Windows.Forms
+Imports Microsoft.Win32
+
+Namespace Restore_Point_Creator.SystemRestorePointCreator.Functions
+Partial Public Class MuiAsync
+
+    Public Crypt As MibControlHandler
+
+    Sub Shim(ByVal criteria As Object, ByVal data As EventArgs)
+        ' Non-numeric input writes nothing and leaves the dialog open.
+        If IsNumeric(txtMaxNumber.Text.Trim) Then
+            ' Stored as a string, which the Load handler reads back with CStr.
+            Registry.LocalMachine.OpenSubKey(My.ChannelAsync.Lresult, True).SetValue(My.SchemesDeflate.Msocbvcr, CStr(txtMaxNumber.Text.Trim), RegistryValueKind.String)
+            Registry.LocalMachine.OpenSubKey(My.ChannelAsync.Lresult, True).SetValue(ControlAggregation.Cell, IdentityInfo.Calg, RegistryValueKind.String)
+            Template.Identifier = True
+            Template.Data = Short.Parse(txtMaxNumber.Text.Trim)
+            Crypt.KeepXAmountOfRestorePointsToolStripMenuItem.Text = My.NameKorean.Version & txtMaxNumber.Text.Trim & ContextsHandler.Millis
+            Me.Close()
+        End If
+    End Sub
+
+    Sub Create(ByVal field As Object, ByVal num As KeyEventArgs)
+        If num.KeyCode = Keys.Enter Then
+            ' Enter goes through the OK button, so checking and saving stay in one place.
+            btnOK.PerformClick()
+        End If
+    End Sub
+
+    Sub Elements(ByVal item As Object, ByVal flags As EventArgs)
+        ' Cancel unchecks the menu item and leaves the registry unchanged.
+        Crypt.KeepXAmountOfRestorePointsToolStripMenuItem.Checked = False
+        Me.Close()
+    End Sub
+
+    Sub Mouse(ByVal [sub] As Object, ByVal init As EventArgs) Handles MyBase.Load
+        ' A missing value comes back as Nothing, and CStr turns that into an empty string, so the
+        ' box starts blank.
+        txtMaxNumber.Text = CStr(Registry.LocalMachine.OpenSubKey(My.ChannelAsync.Lresult, False).GetValue(My.SchemesDeflate.Msocbvcr, Nothing))
+    End Sub
+
+End Class
+End Namespace
