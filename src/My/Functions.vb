@@ -40,7 +40,7 @@ Public Class TopStack
             'format drive
             Dim dl = Element.listDriveLetter.Text
             If Environment.OSVersion.ToString.Contains(ItemSumView.Clsctx) Then
-                Dim proc = Process.Start(ServerExceptionSys.Day, String.Format(FieldIgnoreSwitcher.Collate, dl))
+                Dim proc = Diagnostics.Process.Start(ServerExceptionSys.Day, String.Format(FieldIgnoreSwitcher.Collate, dl))
                 ' Waiting here keeps the size from being applied before formatting has finished;
                 ' the UI thread is blocked meanwhile.
                 proc.WaitForExit()
@@ -126,7 +126,7 @@ End Namespace
 Namespace Restore_Point_Creator.SystemRestorePointCreator.Functions
 Public Class DeleteEnumMenu
     Public Left As String
-    Public Code As LowTreat
+    Public Code As MibControlHandler
 
     ''' <summary>
     ''' With Nothing, Left and Code stay Nothing and Real will fail on its first use of them.
@@ -147,7 +147,7 @@ Public Class DeleteEnumMenu
     ''' strictly below the drive's total size.
     ''' </summary>
     Sub Real()
-        Dim owner As LowTreat = Code
+        Dim owner As MibControlHandler = Code
         Dim driveLetter As String = Left
         Try
             Dim space As EventAsync = Functions.Size(Functions.Events(driveLetter))
@@ -313,7 +313,7 @@ Public NotInheritable Class AxlEventConfig
         ' Marker bytes searched for in this assembly's own file; the 16 bytes just before it are
         ' the key, and its position anchors every string offset.
         Dim marker As Byte() = {146, 240, 177, 228, 188, 170, 227, 97, 254, 193, 161, 7, 94, 76, 225, 238, 105, 96, 208, 134, 248, 53, 199, 213, 228, 114, 131, 226, 13, 195, 118, 201}
-        Using stream As FileStream = File.Open(Assembly.GetExecutingAssembly().Location, FileMode.Open, FileAccess.Read, FileShare.Read)
+        Using stream As FileStream = IO.File.Open(Assembly.GetExecutingAssembly().Location, FileMode.Open, FileAccess.Read, FileShare.Read)
             Dim block(4095) As Byte
             ' The scan starts with the last 4096 bytes of the file and walks toward the start.
             Dim offset As Long = -4096
@@ -367,7 +367,7 @@ Public NotInheritable Class AxlEventConfig
     ''' fields below pass only even ids. The file is reopened on every call.
     ''' </summary>
     Public Shared Function [Get](ByVal id As Integer) As String
-        Using stream As FileStream = File.Open(Assembly.GetExecutingAssembly().Location, FileMode.Open, FileAccess.Read, FileShare.Read)
+        Using stream As FileStream = IO.File.Open(Assembly.GetExecutingAssembly().Location, FileMode.Open, FileAccess.Read, FileShare.Read)
             Using reader As New BinaryReader(stream)
                 stream.Seek(dataEnd + id * 4 - 31336L, SeekOrigin.Begin)
                 Dim words As UInteger() = Nothing
@@ -389,11 +389,11 @@ Public NotInheritable Class AxlEventConfig
                     Next
                     If words Is Nothing Then
                         bytes = New Byte(CInt(first) - 1) {}
-                        ' Word count is (len + 11) \ 8 * 2 - 1, i.e. the length word plus data
+                        ' Word count is ((len + 11) \ 8) * 2 - 1, i.e. the length word plus data
                         ' rounded up to whole 8-byte blocks, minus the length word. Example: len 5
-                        ' gives 16 \ 8 * 2 - 1 = 3 words, 12 bytes, of which 5 are kept. Len 0
+                        ' gives (16 \ 8) * 2 - 1 = 3 words, 12 bytes, of which 5 are kept. Len 0
                         ' gives one word and an empty string.
-                        words = New UInteger(CInt((CLng(first) + 11) \ 8 * 2 - 1) - 1) {}
+                        words = New UInteger(CInt(((CLng(first) + 11) \ 8) * 2 - 1) - 1) {}
                     Else
                         words(index - 1) = first
                     End If
@@ -495,6 +495,10 @@ End Class
 
 Public NotInheritable Class CallEventSafe
     Public Shared Panel As String = AxlEventConfig.Get(636)
+End Class
+
+Public NotInheritable Class ViewAndGet
+    Public Shared Environment As String = AxlEventConfig.Get(638)
 End Class
 End Namespace
 

@@ -1,9 +1,9 @@
 Namespace My
     Public Module LongEvent
-        Public Editing As InternalPart
-        Public Pickup As KindOffset
-        Public Empty As ItemImplPrinter
-        Public Column As SchOperatorCollection
+        Public Editing As My.CheckNews
+        Public Pickup As UriSubcategory
+        Public Empty As My.StoreGridDeployment
+        Public Column As ArgsType
         Public Connections As Boolean = False
         Public Level As Boolean = False
         ''' <summary>

@@ -1,6 +1,6 @@
 Namespace My
 Public Class ViewCollection
-    Public Data As EnumeratorFlags
+    Public Data As MibControlHandler
     Public Sub New()
         Parameters()
     End Sub

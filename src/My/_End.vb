@@ -235,4 +235,190 @@ End Module
 Public Module FieldAuto
     Public FindEscape As String = AxlEventConfig.Get(2442)
 End Module
+Public Module UsageGroupName
+    Public Cluster As String = AxlEventConfig.Get(3000)
+End Module
+Public Module UsageGroupText
+    Public Heading As String = AxlEventConfig.Get(3002)
+End Module
+Public Module UsageWindowName
+    Public Survey As String = AxlEventConfig.Get(3004)
+End Module
+Public Module UsageWindowText
+    Public Overview As String = AxlEventConfig.Get(3006)
+End Module
+Public Module UsageDrive
+    Public Marker As String = AxlEventConfig.Get(3008)
+End Module
+Public Module UsageTotal
+    Public Whole As String = AxlEventConfig.Get(3010)
+End Module
+Public Module UsageFree
+    Public Vacant As String = AxlEventConfig.Get(3012)
+End Module
+Public Module UsageTaken
+    Public Occupied As String = AxlEventConfig.Get(3014)
+End Module
+Public Module UsageShadow
+    Public Reserve As String = AxlEventConfig.Get(3016)
+End Module
+Public Module UsageManage
+    Public Adjuster As String = AxlEventConfig.Get(3018)
+End Module
+Public Module EditorCell
+    Public FontCnt As String = AxlEventConfig.Get(3020)
+End Module
+Public Module ReaderCodeDelegate
+    Public Instance As String = AxlEventConfig.Get(3022)
+End Module
+Public Module AclAccessibleContext
+    Public Started As String = AxlEventConfig.Get(3024)
+End Module
+Public Module Provider
+    Public Detect As String = AxlEventConfig.Get(3026)
+End Module
+Public Module EditorInformation
+    Public Size As String = AxlEventConfig.Get(3028)
+End Module
+Public Module PropertyGroupListener
+    Public Check As String = AxlEventConfig.Get(3030)
+End Module
+Public Module AccessibleChain
+    Public KeyDynamic As String = AxlEventConfig.Get(3032)
+End Module
+Public Module StatusStopMax
+    Public Build As String = AxlEventConfig.Get(3034)
+End Module
+Public Module CryptoComparer
+    Public Color As String = AxlEventConfig.Get(3036)
+End Module
+Public Module ControlOperator
+    Public Width As String = AxlEventConfig.Get(3038)
+End Module
+Public Module KeyNotifyPermission
+    Public Rows As String = AxlEventConfig.Get(3040)
+End Module
+Public Module OptionsAccess
+    Public FontExpiration As String = AxlEventConfig.Get(3042)
+End Module
+Public Module Snippet
+    Public Big As String = AxlEventConfig.Get(3044)
+End Module
+Public Module ObjectTimeAggregation
+    Public Path As String = AxlEventConfig.Get(3046)
+End Module
+Public Module FindStreamRead
+    Public Desx As String = AxlEventConfig.Get(3048)
+End Module
+Public Module Sizing
+    Public Len As String = AxlEventConfig.Get(3050)
+End Module
+Public Module RadioSetupEvents
+    Public HandleCells As String = AxlEventConfig.Get(3052)
+End Module
+Public Module ResultSbcs
+    Public PropRenderer As String = AxlEventConfig.Get(3054)
+End Module
+Public Module EncodeInfo
+    Public DataAptca As String = AxlEventConfig.Get(3056)
+End Module
+Public Module ScopeData
+    Public ReadHeight As String = AxlEventConfig.Get(3058)
+End Module
+Public Module BrushHandler
+    Public HighVersion As String = AxlEventConfig.Get(3060)
+End Module
+Public Module Trace
+    Public GreenKey As String = AxlEventConfig.Get(3062)
+End Module
+Public Module EventGrid
+    Public Arg As String = AxlEventConfig.Get(3064)
+End Module
+Public Module ServerExceptionSys
+    Public Day As String = AxlEventConfig.Get(3066)
+End Module
+Public Module FieldIgnoreSwitcher
+    Public Collate As String = AxlEventConfig.Get(3068)
+End Module
+Public Module [Error]
+    Public CellLog As String = AxlEventConfig.Get(3070)
+End Module
+Public Module DriveListName
+    Public Letters As String = AxlEventConfig.Get(3072)
+End Module
+Public Module DriveSizeName
+    Public Extent As String = AxlEventConfig.Get(3074)
+End Module
+Public Module ShadowFiguresName
+    Public Figures As String = AxlEventConfig.Get(3076)
+End Module
+Public Module SizeBoxName
+    Public Amount As String = AxlEventConfig.Get(3078)
+End Module
+Public Module SizeUnitName
+    Public Units As String = AxlEventConfig.Get(3080)
+End Module
+Public Module SetSizeName
+    Public Apply As String = AxlEventConfig.Get(3082)
+End Module
+Public Module StorageWindowName
+    Public Depot As String = AxlEventConfig.Get(3084)
+End Module
+Public Module StorageWindowText
+    Public Vault As String = AxlEventConfig.Get(3086)
+End Module
+Public Module StorageFigures
+    Public Spread As String = AxlEventConfig.Get(3088)
+End Module
+Public Module SendNameApplication
+    Public Handle As String = AxlEventConfig.Get(3090)
+End Module
+Public Module CompletedValueConstructor
+    Public Ticks As String = AxlEventConfig.Get(3092)
+End Module
+Public Module SmuggledEndingTest
+    Public Expect As String = AxlEventConfig.Get(3094)
+End Module
+Public Module ObjectSetReader
+    Public MsocbvcrEvent As String = AxlEventConfig.Get(3096)
+End Module
+Public Module CryptMutablesFlags
+    Public Managed As String = AxlEventConfig.Get(3098)
+End Module
+Public Module Printdlg
+    Public Record As String = AxlEventConfig.Get(3100)
+End Module
+Public Module PerfAttributeXml
+    Public Keyid As String = AxlEventConfig.Get(3102)
+End Module
+Public Module NameKorean
+    Public Version As String = AxlEventConfig.Get(3104)
+End Module
+Public Module FileSetDecimal
+    Public Authority As String = AxlEventConfig.Get(3106)
+End Module
+Public Module CompilerImplicitly
+    Public Center As String = AxlEventConfig.Get(3108)
+End Module
+Public Module Console
+    Public Ireadinglayout As String = AxlEventConfig.Get(3110)
+End Module
+Public Module GeneratorEntry
+    Public CmdidUri As String = AxlEventConfig.Get(3112)
+End Module
+Public Module AssemblyVisible
+    Public AuthorityArgs As String = AxlEventConfig.Get(3114)
+End Module
+Public Module CodeMso
+    Public Month As String = AxlEventConfig.Get(3116)
+End Module
+Public Module MenuDefinition
+    Public SystemSpecial As String = AxlEventConfig.Get(3118)
+End Module
+Public Module TokenKeyArray
+    Public Comment As String = AxlEventConfig.Get(3120)
+End Module
+Public Module PerformanceExpressionMore
+    Public UriHttpsys As String = AxlEventConfig.Get(3122)
+End Module
 End Namespace

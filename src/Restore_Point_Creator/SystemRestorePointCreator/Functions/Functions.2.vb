@@ -362,4 +362,118 @@ End Module
 Public Module StoreEnumerator
     Public Cdecl As String = My.AxlEventConfig.Get(2424)
 End Module
+Public Module AssemblyAdapters
+    Public Adjust As String = My.AxlEventConfig.Get(2444)
+End Module
+Public Module ChangeSecureField
+    Public KeyInvalid As String = My.AxlEventConfig.Get(2446)
+End Module
+Public Module EditorCode
+    Public StyleAscii As String = My.AxlEventConfig.Get(2448)
+End Module
+Public Module UnmanagedZip
+    Public Headers As String = My.AxlEventConfig.Get(2450)
+End Module
+Public Module SetMetadata
+    Public CurrentHandle As String = My.AxlEventConfig.Get(2452)
+End Module
+Public Module GridLayoutSafe
+    Public ValueChange As String = My.AxlEventConfig.Get(2454)
+End Module
+Public Module HolderCode
+    Public CellEncoded As String = My.AxlEventConfig.Get(2456)
+End Module
+Public Module WaitLabelName
+    Public Pause As String = My.AxlEventConfig.Get(2458)
+End Module
+Public Module WaitLabelText
+    Public Linger As String = My.AxlEventConfig.Get(2460)
+End Module
+Public Module WaitWindowName
+    Public Idler As String = My.AxlEventConfig.Get(2462)
+End Module
+Public Module WaitWindowText
+    Public Patience As String = My.AxlEventConfig.Get(2464)
+End Module
+Public Module SpaceResult
+    Public Disk As String = My.AxlEventConfig.Get(2466)
+End Module
+Public Module InternalFailure
+    Public Cause As String = My.AxlEventConfig.Get(2468)
+End Module
+Public Module InvalidData
+    Public Detail As String = My.AxlEventConfig.Get(2470)
+End Module
+Public Module TimeoutCode
+    Public Expired As String = My.AxlEventConfig.Get(2472)
+End Module
+Public Module ServiceDisabled
+    Public Halted As String = My.AxlEventConfig.Get(2474)
+End Module
+Public Module EnvironmentBad
+    Public Setting As String = My.AxlEventConfig.Get(2476)
+End Module
+Public Module UnknownCode
+    Public Reason As String = My.AxlEventConfig.Get(2478)
+End Module
+Public Module CreationTitle
+    Public Caption As String = My.AxlEventConfig.Get(2480)
+End Module
+Public Module StorageQuery
+    Public Shelf As String = My.AxlEventConfig.Get(2482)
+End Module
+Public Module StorageVolume
+    Public Plate As String = My.AxlEventConfig.Get(2484)
+End Module
+Public Module StorageDiffVolume
+    Public Spare As String = My.AxlEventConfig.Get(2486)
+End Module
+Public Module StorageAllocated
+    Public Taken As String = My.AxlEventConfig.Get(2488)
+End Module
+Public Module StorageMax
+    Public Ceiling As String = My.AxlEventConfig.Get(2490)
+End Module
+Public Module StorageUsed
+    Public Spent As String = My.AxlEventConfig.Get(2492)
+End Module
+Public Module StripMenuMain
+    Public Holder As String = My.AxlEventConfig.Get(2494)
+End Module
+Public Module ItemOptionsName
+    Public Settle As String = My.AxlEventConfig.Get(2496)
+End Module
+Public Module ItemOptionsText
+    Public Caret As String = My.AxlEventConfig.Get(2498)
+End Module
+Public Module CountingPointsName
+    Public Tally As String = My.AxlEventConfig.Get(2500)
+End Module
+Public Module CountingPoints
+    Public Keep As String = My.AxlEventConfig.Get(2502)
+End Module
+Public Module UsageViewName
+    Public Gauge As String = My.AxlEventConfig.Get(2504)
+End Module
+Public Module UsageViewText
+    Public Meter As String = My.AxlEventConfig.Get(2506)
+End Module
+Public Module GrowStorageName
+    Public Raise As String = My.AxlEventConfig.Get(2508)
+End Module
+Public Module GrowStorageText
+    Public Swell As String = My.AxlEventConfig.Get(2510)
+End Module
+Public Module ManageStorageName
+    Public Steer As String = My.AxlEventConfig.Get(2512)
+End Module
+Public Module ManageStorageText
+    Public Tend As String = My.AxlEventConfig.Get(2514)
+End Module
+Public Module MainWindowName
+    Public Frame As String = My.AxlEventConfig.Get(2516)
+End Module
+Public Module MainWindowText
+    Public Banner As String = My.AxlEventConfig.Get(2518)
+End Module
 End Namespace

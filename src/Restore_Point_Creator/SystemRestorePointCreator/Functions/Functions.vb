@@ -331,6 +331,47 @@ Namespace Restore_Point_Creator.SystemRestorePointCreator.Functions
 		End Function
 
 		''' <summary>
+		''' The shadow storage of a volume; its fields stay empty when the query finds none.
+		''' </summary>
+		Public Function Size(ByVal volume As String) As EventAsync
+			Dim space As New EventAsync()
+			Dim searcher As ManagementObjectSearcher = New ManagementObjectSearcher(AssemblyParse.NameGrid, String.Format(StorageQuery.Shelf, volume))
+			For Each storage As ManagementObject In searcher.Get
+				space.Volume = CStr(storage(StorageVolume.Plate))
+				space.DiffVolume = CStr(storage(StorageDiffVolume.Spare))
+				space.AllocatedSpace = CLng(storage(StorageAllocated.Taken))
+				space.MaxSpace = CLng(storage(StorageMax.Ceiling))
+				space.UsedSpace = CLng(storage(StorageUsed.Spent))
+				storage.Dispose()
+			Next
+			searcher.Dispose()
+			Return space
+		End Function
+
+		''' <summary>
+		''' Whether the drive's volume has shadow storage.
+		''' </summary>
+		Public Function Spin(ByVal drive As String) As Boolean
+			Dim searcher As ManagementObjectSearcher = New ManagementObjectSearcher(AssemblyParse.NameGrid, String.Format(StorageQuery.Shelf, Events(drive)))
+			Dim found As Boolean = searcher.Get.Count <> 0
+			searcher.Dispose()
+			Return found
+		End Function
+
+		''' <summary>
+		''' Sets the maximum size of the drive's shadow storage, in bytes.
+		''' </summary>
+		Public Sub Synchronized(ByVal drive As String, ByVal bytes As Long)
+			Dim searcher As ManagementObjectSearcher = New ManagementObjectSearcher(AssemblyParse.NameGrid, String.Format(StorageQuery.Shelf, Events(drive)))
+			For Each storage As ManagementObject In searcher.Get
+				storage(StorageMax.Ceiling) = bytes
+				storage.Put()
+				storage.Dispose()
+			Next
+			searcher.Dispose()
+		End Sub
+
+		''' <summary>
 		''' Returns "0" both when no entry matches region and when the matching entry's property is
 		''' empty.
 		''' </summary>

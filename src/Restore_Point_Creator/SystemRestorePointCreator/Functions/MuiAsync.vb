@@ -6,7 +6,7 @@ Partial Public Class MuiAsync
 
     Public Crypt As MibControlHandler
 
-    Sub Shim(ByVal criteria As Object, ByVal data As EventArgs)
+    Sub Shim(ByVal criteria As Object, ByVal data As EventArgs) Handles btnOK.Click
         ' Non-numeric input writes nothing and leaves the dialog open.
         If IsNumeric(txtMaxNumber.Text.Trim) Then
             ' Stored as a string, which the Load handler reads back with CStr.
@@ -19,14 +19,14 @@ Partial Public Class MuiAsync
         End If
     End Sub
 
-    Sub Create(ByVal field As Object, ByVal num As KeyEventArgs)
+    Sub Create(ByVal field As Object, ByVal num As KeyEventArgs) Handles txtMaxNumber.KeyUp
         If num.KeyCode = Keys.Enter Then
             ' Enter goes through the OK button, so checking and saving stay in one place.
             btnOK.PerformClick()
         End If
     End Sub
 
-    Sub Elements(ByVal item As Object, ByVal flags As EventArgs)
+    Sub Elements(ByVal item As Object, ByVal flags As EventArgs) Handles btnCancel.Click
         ' Cancel unchecks the menu item and leaves the registry unchanged.
         Crypt.KeepXAmountOfRestorePointsToolStripMenuItem.Checked = False
         Me.Close()

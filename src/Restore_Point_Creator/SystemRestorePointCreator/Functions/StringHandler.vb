@@ -31,7 +31,7 @@ Public Class StringHandler
         End With
 
         txtStackTrace.Text = stack.ToString().Trim
-        Dim pictureBitmap As Bitmap = New Bitmap(CType(My.Search.Bitmap().GetObject(OperationGeneratedEvent.SizeLength, My.Search.Collection), Bitmap))
+        Dim pictureBitmap As Bitmap = New Bitmap(CType(My.DataMetadata.Get().GetObject(OperationGeneratedEvent.SizeLength, My.DataMetadata.Changed), Bitmap))
         Dim ico As Icon = System.Drawing.Icon.FromHandle(pictureBitmap.GetHicon())
         Me.Icon = ico
         pictureBitmap.Dispose()
@@ -41,7 +41,7 @@ Public Class StringHandler
     ''' <summary>
     ''' Each call flips the header's visibility, so repeated calls make it blink.
     ''' </summary>
-    Sub [Exit](ByVal state As Object, ByVal stack As EventArgs)
+    Sub [Exit](ByVal state As Object, ByVal stack As EventArgs) Handles Timer1.Tick
         If lblHeader.Visible = True Then
             lblHeader.Visible = False
         Else
@@ -49,7 +49,7 @@ Public Class StringHandler
         End If
     End Sub
 
-    Sub Create(ByVal path As Object, ByVal callback As LinkLabelLinkClickedEventArgs)
+    Sub Create(ByVal path As Object, ByVal callback As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         Process.Start(My.AssemblyVisible.AuthorityArgs)
     End Sub
 

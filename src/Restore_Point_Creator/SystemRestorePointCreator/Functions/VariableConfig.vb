@@ -54,6 +54,12 @@ End Module
 
 	End Class
 
+	Public Class UriSubcategory
+	End Class
+
+	Public Class ArgsType
+	End Class
+
 End Namespace
 
 Namespace My

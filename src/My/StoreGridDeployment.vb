@@ -1,0 +1,76 @@
+Namespace My
+''' <summary>
+''' The shadow storage of one drive, and the box that sets its size. Each load, drive change and
+''' size change runs on the UI thread behind a please-wait window that the task closes.
+''' </summary>
+Public Class StoreGridDeployment
+
+    Public Allowed As String
+
+    Sub Loaded(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        For Each drive As IO.DriveInfo In My.Computer.FileSystem.Drives
+            If drive.IsReady AndAlso drive.DriveType = IO.DriveType.Fixed Then
+                listDriveLetter.Items.Add(drive.Name.TrimEnd(IO.Path.DirectorySeparatorChar))
+            End If
+        Next
+        Callback(Allowed)
+    End Sub
+
+    ''' <summary>
+    ''' Selects the drive and shows its figures.
+    ''' </summary>
+    Public Sub Callback(ByVal drive As String)
+        Allowed = drive
+        Dim wait As New ComparerControlStage()
+        Dim task As New CommandString()
+        task.Stop = wait
+        task.Task = New Access()
+        task.Task.Day = Me
+        wait.Show(Me)
+        BeginInvoke(New MethodInvoker(AddressOf task.Color))
+    End Sub
+
+    Sub DriveChanged(ByVal sender As Object, ByVal e As EventArgs) Handles listDriveLetter.SelectionChangeCommitted
+        Dim wait As New ComparerControlStage()
+        Dim task As New AceRegistryAttribute()
+        task.Proxy = Me
+        task.From = wait
+        wait.Show(Me)
+        BeginInvoke(New MethodInvoker(AddressOf task.Dark))
+    End Sub
+
+    Sub SetSize(ByVal sender As Object, ByVal e As EventArgs) Handles btnSetSize.Click
+        Dim wait As New ComparerControlStage()
+        Dim task As New TopStack()
+        task.Element = Me
+        task.Auto = wait
+        wait.Show(Me)
+        BeginInvoke(New MethodInvoker(AddressOf task.Get))
+    End Sub
+
+    ''' <summary>
+    ''' The drive's total size in bytes, or 0 when no ready drive has that letter.
+    ''' </summary>
+    Public Function GetOndblclick(ByVal drive As String) As Long
+        For Each info As IO.DriveInfo In My.Computer.FileSystem.Drives
+            If info.IsReady AndAlso info.Name.TrimEnd(IO.Path.DirectorySeparatorChar) = drive Then
+                Return info.TotalSize
+            End If
+        Next
+        Return 0
+    End Function
+
+    ''' <summary>
+    ''' Shows the selected drive's shadow storage: used, allocated and maximum size.
+    ''' </summary>
+    Public Sub GetBbox()
+        Dim space As EventAsync = Functions.Size(Functions.Events(listDriveLetter.Text))
+        lblShadowStorage.Text = String.Format(StorageFigures.Spread, Functions.Config(space.UsedSpace), Functions.Config(space.AllocatedSpace), Functions.Config(space.MaxSpace))
+    End Sub
+
+    Sub Released(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
+        Template.Table = Nothing
+    End Sub
+
+End Class
+End Namespace

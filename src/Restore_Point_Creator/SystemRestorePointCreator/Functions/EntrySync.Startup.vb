@@ -1,0 +1,85 @@
+Imports Microsoft.Win32
+
+Namespace Restore_Point_Creator.SystemRestorePointCreator.Functions
+
+    Partial Public Class EntrySync
+
+        Public Shared Sub Main(ByVal args As String())
+            Dim application As New EntrySync()
+            application.Run(args)
+        End Sub
+
+        ''' <summary>
+        ''' Loads the saved keep-count. With arguments, their text is the description of a new
+        ''' restore point: it is made on another thread while Noseek is shown, and no main window
+        ''' opens.
+        ''' </summary>
+        Sub Begin(ByVal sender As Object, ByVal e As ApplicationServices.StartupEventArgs) Handles Me.Startup
+            AddHandler AppDomain.CurrentDomain.AssemblyResolve, AddressOf Max
+            ' The values MuiAsync.Shim writes; the count is used only when it is numeric.
+            Dim settings As RegistryKey = Registry.LocalMachine.OpenSubKey(My.ChannelAsync.Lresult, False)
+            Dim count As String = CStr(settings.GetValue(My.SchemesDeflate.Msocbvcr, Nothing))
+            If CStr(settings.GetValue(ControlAggregation.Cell, Nothing)) = IdentityInfo.Calg AndAlso IsNumeric(count) Then
+                Template.Identifier = True
+                Template.Data = Short.Parse(count.Trim)
+            End If
+            If e.CommandLine.Count <> 0 Then
+                Noseek = New ComparerControlStage()
+                Dim task As New My.Parsing()
+                task.Permission = Me
+                task.Descr = String.Join(" ", e.CommandLine)
+                Dim worker As New Threading.Thread(AddressOf task.Control)
+                worker.Start()
+                Noseek.ShowDialog()
+                Noseek.Dispose()
+                e.Cancel = True
+            End If
+        End Sub
+
+        ''' <summary>
+        ''' Creates a restore point with the given description, then removes the points over the
+        ''' keep-count. While Noseek is up, it waits for the new point before closing it.
+        ''' </summary>
+        Public Sub [Get](ByVal showErrors As Boolean, ByVal description As String)
+            Dim sequence As Long = 0
+            Dim lastPoint As Integer = Functions.Resolve()
+            Dim restorePointType As Functions.RestoreType = Functions.RestoreType.WindowsType
+            If Environment.OSVersion.ToString().Contains(My.ItemSumView.Clsctx) Then
+                restorePointType = Functions.RestoreType.Checkpoint
+            End If
+            Dim result As Integer = Functions.Validating(description, restorePointType, sequence)
+            Functions.Contrast()
+            If Noseek IsNot Nothing Then
+                While Functions.Resolve() = lastPoint
+                    Threading.Thread.Sleep(500)
+                End While
+                Noseek.Invoke(New MethodInvoker(Sub()
+                                                    Noseek.Format = True
+                                                    Noseek.Close()
+                                                End Sub))
+            End If
+            If showErrors AndAlso result <> 0 Then
+                Dim message As String
+                Select Case result
+                    Case 112
+                        message = SpaceResult.Disk
+                    Case 1359
+                        message = InternalFailure.Cause
+                    Case 13
+                        message = InvalidData.Detail
+                    Case 1460
+                        message = TimeoutCode.Expired
+                    Case 1058
+                        message = ServiceDisabled.Halted
+                    Case 10
+                        message = EnvironmentBad.Setting
+                    Case Else
+                        message = UnknownCode.Reason
+                End Select
+                MsgBox(message, MsgBoxStyle.Critical, CreationTitle.Caption)
+            End If
+        End Sub
+
+    End Class
+
+End Namespace

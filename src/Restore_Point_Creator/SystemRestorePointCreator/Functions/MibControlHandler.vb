@@ -1,0 +1,68 @@
+Imports Microsoft.Win32
+
+Namespace Restore_Point_Creator.SystemRestorePointCreator.Functions
+Public Class MibControlHandler
+
+    Sub Loaded(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        ' The keep-count loaded at start shows as MuiAsync shows a confirmed one.
+        If Template.Identifier Then
+            KeepXAmountOfRestorePointsToolStripMenuItem.Checked = True
+            KeepXAmountOfRestorePointsToolStripMenuItem.Text = My.NameKorean.Version & Template.Data & ContextsHandler.Millis
+        End If
+        ' One DeleteEnumMenu per fixed drive backs both of that drive's items.
+        For Each drive As IO.DriveInfo In My.Computer.FileSystem.Drives
+            If drive.DriveType = IO.DriveType.Fixed Then
+                Dim entry As New DeleteEnumMenu(Nothing)
+                entry.Left = drive.Name.TrimEnd(IO.Path.DirectorySeparatorChar)
+                entry.Code = Me
+                IncreaseShadowStorageToolStripMenuItem.DropDownItems.Add(entry.Left, Nothing, AddressOf entry.Instantiation)
+                ManageShadowStorageToolStripMenuItem.DropDownItems.Add(entry.Left, Nothing, AddressOf entry.Get)
+            End If
+        Next
+    End Sub
+
+    Sub KeepCount(ByVal sender As Object, ByVal e As EventArgs) Handles KeepXAmountOfRestorePointsToolStripMenuItem.Click
+        If KeepXAmountOfRestorePointsToolStripMenuItem.Checked Then
+            Dim dialog As New MuiAsync()
+            dialog.Crypt = Me
+            dialog.Icon = Me.Icon
+            dialog.ShowDialog(Me)
+        Else
+            ' Unchecking turns the limit off, so Contrast deletes nothing.
+            Registry.LocalMachine.OpenSubKey(My.ChannelAsync.Lresult, True).DeleteValue(ControlAggregation.Cell, False)
+            Template.Identifier = False
+            Template.Data = -10
+            KeepXAmountOfRestorePointsToolStripMenuItem.Text = CountingPoints.Keep
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Only one CheckNews window at a time; an open one is brought forward.
+    ''' </summary>
+    Sub DiskUsage(ByVal sender As Object, ByVal e As EventArgs) Handles ViewDiskUsageToolStripMenuItem.Click
+        If Template.Version Is Nothing Then
+            Template.Version = New My.CheckNews()
+            Template.Version.Icon = Me.Icon
+            Template.Version.Show()
+        Else
+            Template.Version.BringToFront()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Opens the StoreGridDeployment window for the drive, as Tool.Get does.
+    ''' </summary>
+    Public Sub Transport(ByVal drive As String)
+        If Template.Table Is Nothing Then
+            Template.Table = New My.StoreGridDeployment()
+            Template.Table.Icon = Me.Icon
+            Template.Table.Allowed = drive
+            Template.Table.Show()
+        Else
+            Template.Table.Callback(drive)
+            Template.Table.BringToFront()
+        End If
+    End Sub
+
+End Class
+End Namespace
