@@ -27,7 +27,8 @@ Public Class StoreGridDeployment
         task.Task = New Access()
         task.Task.Day = Me
         wait.Show(Me)
-        BeginInvoke(New MethodInvoker(AddressOf task.Color))
+        wait.Update()
+        task.Color()
     End Sub
 
     Sub DriveChanged(ByVal sender As Object, ByVal e As EventArgs) Handles listDriveLetter.SelectionChangeCommitted
@@ -36,7 +37,8 @@ Public Class StoreGridDeployment
         task.Proxy = Me
         task.From = wait
         wait.Show(Me)
-        BeginInvoke(New MethodInvoker(AddressOf task.Dark))
+        wait.Update()
+        task.Dark()
     End Sub
 
     Sub SetSize(ByVal sender As Object, ByVal e As EventArgs) Handles btnSetSize.Click
@@ -45,7 +47,8 @@ Public Class StoreGridDeployment
         task.Element = Me
         task.Auto = wait
         wait.Show(Me)
-        BeginInvoke(New MethodInvoker(AddressOf task.Get))
+        wait.Update()
+        task.Get()
     End Sub
 
     ''' <summary>

@@ -39,8 +39,8 @@ Namespace Restore_Point_Creator.SystemRestorePointCreator.Functions
         End Sub
 
         Public Sub Code(ByVal value As Object, ByVal name As ApplicationServices.UnhandledExceptionEventArgs) Handles Me.UnhandledException
-            ' The exception message is passed as both of the first two arguments.
-            GridBrushSoap.Executable(name.Exception.Message, name.Exception.Message, name.Exception.GetType())
+            ' The report shows the exception's message, its stack trace and its type.
+            GridBrushSoap.Executable(name.Exception.Message, name.Exception.StackTrace, name.Exception.GetType())
         End Sub
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _

@@ -1,0 +1,79 @@
+Imports Microsoft.Win32
+
+''' <summary>
+''' Keep X restore points: the main window's item, MuiAsync, and Template.Data that Contrast reads.
+''' </summary>
+Public Class KeepCountTests
+    Implements IDisposable
+
+    Private ReadOnly Window As MibControlHandler = New StartedProgram().MainWindow()
+    Private ReadOnly Dialog As New MuiAsync()
+
+    Public Sub New()
+        Template.Identifier = False
+        Template.Data = -10
+        Window.Show()
+        Dialog.Crypt = Window
+        Dialog.Show()
+        StartedProgram.Pump()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Dialog.Dispose()
+        Window.Close()
+        ' The values MuiAsync.Shim writes under the machine key.
+        Registry.LocalMachine.OpenSubKey(My.ChannelAsync.Lresult, True).DeleteValue(ControlAggregation.Cell, False)
+        Template.Identifier = False
+        Template.Data = -10
+    End Sub
+
+    <Fact>
+    Public Sub ConfirmedCountReachesTheLimitAndTheMenuText()
+        Window.KeepXAmountOfRestorePointsToolStripMenuItem.Checked = True
+        Dialog.txtMaxNumber.Text = " 12 "
+        Dialog.btnOK.PerformClick()
+        Assert.True(Template.Identifier)
+        Assert.Equal(12S, Template.Data)
+        Assert.Equal(My.NameKorean.Version & "12" & ContextsHandler.Millis, Window.KeepXAmountOfRestorePointsToolStripMenuItem.Text)
+        Assert.False(Dialog.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub NonNumericCountIsRefusedAndTheDialogStays()
+        Dialog.txtMaxNumber.Text = "twelve"
+        Dialog.btnOK.PerformClick()
+        Assert.False(Template.Identifier)
+        Assert.Equal(-10S, Template.Data)
+        Assert.True(Dialog.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub CancelUnchecksTheItem()
+        Window.KeepXAmountOfRestorePointsToolStripMenuItem.Checked = True
+        Dialog.btnCancel.PerformClick()
+        Assert.False(Window.KeepXAmountOfRestorePointsToolStripMenuItem.Checked)
+        Assert.False(Dialog.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub UncheckingTheItemTurnsTheLimitOff()
+        Template.Identifier = True
+        Template.Data = 5
+        Window.KeepXAmountOfRestorePointsToolStripMenuItem.Checked = True
+        Window.KeepXAmountOfRestorePointsToolStripMenuItem.PerformClick()
+        Assert.False(Window.KeepXAmountOfRestorePointsToolStripMenuItem.Checked)
+        Assert.False(Template.Identifier)
+        Assert.Equal(-10S, Template.Data)
+    End Sub
+
+    <Fact>
+    Public Sub TheMainWindowShowsASavedLimit()
+        Template.Identifier = True
+        Template.Data = 7
+        Dim second As MibControlHandler = New MibControlHandler()
+        second.Show()
+        Assert.True(second.KeepXAmountOfRestorePointsToolStripMenuItem.Checked)
+        Assert.Equal(My.NameKorean.Version & "7" & ContextsHandler.Millis, second.KeepXAmountOfRestorePointsToolStripMenuItem.Text)
+        second.Close()
+    End Sub
+End Class
