@@ -1,7 +1,6 @@
 Namespace My
 ''' <summary>
-''' The shadow storage of one drive, and the box that sets its size. Each load, drive change and
-''' size change runs on the UI thread behind a please-wait window that the task closes.
+''' The shadow storage of one drive, and the box that sets its size.
 ''' </summary>
 Public Class StoreGridDeployment
 
@@ -21,34 +20,34 @@ Public Class StoreGridDeployment
     ''' </summary>
     Public Sub Callback(ByVal drive As String)
         Allowed = drive
-        Dim wait As New ComparerControlStage()
         Dim task As New CommandString()
-        task.Stop = wait
+        task.Stop = New ComparerControlStage()
         task.Task = New Access()
         task.Task.Day = Me
-        wait.Show(Me)
-        wait.Update()
-        task.Color()
+        Behind(task.Stop, AddressOf task.Color)
     End Sub
 
     Sub DriveChanged(ByVal sender As Object, ByVal e As EventArgs) Handles listDriveLetter.SelectionChangeCommitted
-        Dim wait As New ComparerControlStage()
         Dim task As New AceRegistryAttribute()
         task.Proxy = Me
-        task.From = wait
-        wait.Show(Me)
-        wait.Update()
-        task.Dark()
+        task.From = New ComparerControlStage()
+        Behind(task.From, AddressOf task.Dark)
     End Sub
 
     Sub SetSize(ByVal sender As Object, ByVal e As EventArgs) Handles btnSetSize.Click
-        Dim wait As New ComparerControlStage()
         Dim task As New TopStack()
         task.Element = Me
-        task.Auto = wait
+        task.Auto = New ComparerControlStage()
+        Behind(task.Auto, AddressOf task.Get)
+    End Sub
+
+    ''' <summary>
+    ''' Runs the task on the UI thread while its please-wait window is up; the task closes it.
+    ''' </summary>
+    Sub Behind(ByVal wait As ComparerControlStage, ByVal task As MethodInvoker)
         wait.Show(Me)
         wait.Update()
-        task.Get()
+        task()
     End Sub
 
     ''' <summary>
