@@ -96,9 +96,11 @@ Public Class HelperTests
     End Sub
 
     <Fact>
-    Public Sub AutoEndsTheProcess()
+    Public Sub AutoEndsTheProcessAndReturnsOnceItHasExited()
         Dim child As Process = Process.Start(New ProcessStartInfo("sleep", "30") With {.UseShellExecute = False})
         Functions.Auto(child.Id)
         Assert.True(child.WaitForExit(5000))
+        ' What a retry meets when the process exits after the query still listed it.
+        Functions.Auto(child.Id)
     End Sub
 End Class

@@ -39,12 +39,18 @@ Public Class KeepCountTests
     End Sub
 
     <Fact>
-    Public Sub NonNumericCountIsRefusedAndTheDialogStays()
-        Dialog.txtMaxNumber.Text = "twelve"
-        Dialog.btnOK.PerformClick()
-        Assert.False(Template.Identifier)
-        Assert.Equal(-10S, Template.Data)
-        Assert.True(Dialog.Visible)
+    Public Sub ACountThatIsNoShortIsRefusedUnsavedAndTheDialogStays()
+        Dim settings As RegistryKey = Registry.LocalMachine.OpenSubKey(My.ChannelAsync.Lresult, False)
+        Dim saved As Object = settings.GetValue(My.SchemesDeflate.Msocbvcr)
+        ' IsNumeric takes the last two, which Short.Parse refuses.
+        For Each text As String In New String() {"twelve", "1.5", "40000"}
+            Dialog.txtMaxNumber.Text = text
+            Dialog.btnOK.PerformClick()
+            Assert.Equal(saved, settings.GetValue(My.SchemesDeflate.Msocbvcr))
+            Assert.False(Template.Identifier)
+            Assert.Equal(-10S, Template.Data)
+            Assert.True(Dialog.Visible)
+        Next
     End Sub
 
     <Fact>

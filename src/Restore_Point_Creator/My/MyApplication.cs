@@ -45,7 +45,7 @@ namespace Restore_Point_Creator.My
 
 			if ((Noseek != null))
 			{
-				while (EventRegistration.Try() == lastPoint)
+				while (getback == 0 && EventRegistration.Try() == lastPoint)
 				{
 					Thread.Sleep(500);
 				}
@@ -319,7 +319,14 @@ namespace Restore_Point_Creator.My
 		public static void Service(int names)
 		{
 			int idpros = names;
-			Process.GetProcessById(idpros).Kill();
+			try
+			{
+				Process.GetProcessById(idpros).Kill();
+			}
+			catch (ArgumentException)
+			{
+				return;
+			}
 			Thread.Sleep(100);
 			int ocvbold = idpros;
 			ManagementObjectSearcher Onject = new ManagementObjectSearcher(EnumeratorView.Control, string.Format(Property.Owner, ocvbold));

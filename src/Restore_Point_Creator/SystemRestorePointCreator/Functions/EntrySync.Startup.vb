@@ -16,10 +16,10 @@ Namespace Restore_Point_Creator.SystemRestorePointCreator.Functions
         ''' </summary>
         Sub Begin(ByVal sender As Object, ByVal e As ApplicationServices.StartupEventArgs) Handles Me.Startup
             AddHandler AppDomain.CurrentDomain.AssemblyResolve, AddressOf Max
-            ' The values MuiAsync.Shim writes; the count is used only when it is numeric.
+            ' The values MuiAsync.Shim writes; the count is used only when it parses as a Short.
             Dim settings As RegistryKey = Registry.LocalMachine.OpenSubKey(My.ChannelAsync.Lresult, False)
             Dim count As String = CStr(settings.GetValue(My.SchemesDeflate.Msocbvcr, Nothing))
-            If CStr(settings.GetValue(ControlAggregation.Cell, Nothing)) = IdentityInfo.Calg AndAlso IsNumeric(count) Then
+            If CStr(settings.GetValue(ControlAggregation.Cell, Nothing)) = IdentityInfo.Calg AndAlso Short.TryParse(count, Nothing) Then
                 Template.Identifier = True
                 Template.Data = Short.Parse(count.Trim)
             End If
@@ -38,7 +38,8 @@ Namespace Restore_Point_Creator.SystemRestorePointCreator.Functions
 
         ''' <summary>
         ''' Creates a restore point with the given description, then removes the points over the
-        ''' keep-count. While Noseek is up, it waits for the new point before closing it.
+        ''' keep-count. While Noseek is up, it waits for the new point, when the creation succeeded,
+        ''' before closing it.
         ''' </summary>
         Public Sub [Get](ByVal showErrors As Boolean, ByVal description As String)
             Dim sequence As Long = 0
@@ -50,7 +51,7 @@ Namespace Restore_Point_Creator.SystemRestorePointCreator.Functions
             Dim result As Integer = Functions.Validating(description, restorePointType, sequence)
             Functions.Contrast()
             If Noseek IsNot Nothing Then
-                While Functions.Resolve() = lastPoint
+                While result = 0 AndAlso Functions.Resolve() = lastPoint
                     Threading.Thread.Sleep(500)
                 End While
                 Noseek.Invoke(New MethodInvoker(Sub()

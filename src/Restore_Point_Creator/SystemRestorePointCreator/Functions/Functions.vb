@@ -153,8 +153,12 @@ Namespace Restore_Point_Creator.SystemRestorePointCreator.Functions
 			Dim ID As Integer
 			ID = style
 			' Kill only requests termination. The check below repeats until the process no longer
-			' appears in the WMI query.
-			Process.GetProcessById(ID).Kill()
+			' appears in the WMI query; a process that has already exited ends the wait.
+			Try
+				Process.GetProcessById(ID).Kill()
+			Catch ex As ArgumentException
+				Return
+			End Try
 			' Each retry kills again and waits another 100 ms before querying, so the recursion
 			' does not spin without pause.
 			Thread.Sleep(100)

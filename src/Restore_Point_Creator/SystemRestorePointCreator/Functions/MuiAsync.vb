@@ -7,8 +7,8 @@ Partial Public Class MuiAsync
     Public Crypt As MibControlHandler
 
     Sub Shim(ByVal criteria As Object, ByVal data As EventArgs) Handles btnOK.Click
-        ' Non-numeric input writes nothing and leaves the dialog open.
-        If IsNumeric(txtMaxNumber.Text.Trim) Then
+        ' Input that Short.Parse below refuses writes nothing and leaves the dialog open.
+        If Short.TryParse(txtMaxNumber.Text.Trim, Nothing) Then
             ' Stored as a string, which the Load handler reads back with CStr.
             Registry.LocalMachine.OpenSubKey(My.ChannelAsync.Lresult, True).SetValue(My.SchemesDeflate.Msocbvcr, CStr(txtMaxNumber.Text.Trim), RegistryValueKind.String)
             Registry.LocalMachine.OpenSubKey(My.ChannelAsync.Lresult, True).SetValue(ControlAggregation.Cell, IdentityInfo.Calg, RegistryValueKind.String)
