@@ -94,6 +94,7 @@ namespace Restore_Point_Creator.My
 
 			if ((pathObject.Get().Count == 0))
 			{
+				pathObject.Dispose();
 				return 0;
 			}
 
@@ -104,6 +105,7 @@ namespace Restore_Point_Creator.My
 					array.Add(item[Result.DataState].ToString());
 				}
 			}
+			pathObject.Dispose();
 
 			if ((array.Count == 0))
 			{
@@ -351,19 +353,24 @@ namespace Restore_Point_Creator.My
 		{
 			int functionReturnValue = 0;
 			ManagementObjectSearcher pathObject = new ManagementObjectSearcher(Assembly.Null, Store.Argument);
+			ManagementObjectCollection points = pathObject.Get();
 			ArrayList array = new ArrayList();
 
-			if ((pathObject.Get().Count == 0))
+			if ((points.Count == 0))
 			{
+				points.Dispose();
+				pathObject.Dispose();
 				functionReturnValue = 0;
 				return functionReturnValue;
 			}
 			else
 			{
-				foreach (ManagementObject item in pathObject.Get())
+				foreach (ManagementObject item in points)
 				{
 					array.Add(item[Result.DataState].ToString());
 				}
+				points.Dispose();
+				pathObject.Dispose();
 				functionReturnValue = int.Parse(Conversions.ToString(array[checked(array.Count - 1)]));
 
 			}
@@ -443,6 +450,8 @@ namespace Restore_Point_Creator.My
 
 				if (Operators.ConditionalCompareObjectEqual(item[FileForwardedAttributes.Signature], null, false))
 				{
+					pathObject.Dispose();
+					item.Dispose();
 					return null;
 				}
 
@@ -471,6 +480,9 @@ namespace Restore_Point_Creator.My
 
 				if (Operators.ConditionalCompareObjectEqual(item[InfoService.Object], null, false))
 				{
+					items.Dispose();
+					pathObject.Dispose();
+					item.Dispose();
 					return Conversions.ToString(0);
 				}
 
@@ -553,7 +565,7 @@ namespace Restore_Point_Creator.My
 			if ((Bkgd == SortOrder.Ascending)) {
 				if ((Information.IsNumeric(ch) && Information.IsNumeric(wd)))
 				{
-					return Conversion.Val(ch).CompareTo(Conversion.Val(wd));
+					return Conversions.ToDouble(ch).CompareTo(Conversions.ToDouble(wd));
 				}
 				else if ((Information.IsDate(ch) && Information.IsDate(wd)))
 				{
@@ -564,7 +576,7 @@ namespace Restore_Point_Creator.My
 					return String.Compare(ch, wd);
 				}
 			} else if ((Information.IsNumeric(ch) && Information.IsNumeric(wd))) {
-				return Conversion.Val(wd).CompareTo(Conversion.Val(ch));
+				return Conversions.ToDouble(wd).CompareTo(Conversions.ToDouble(ch));
 			} else if ((Information.IsDate(ch) && Information.IsDate(wd))) {
 				return DateTime.Parse(wd).CompareTo(DateTime.Parse(ch));
 			} else {

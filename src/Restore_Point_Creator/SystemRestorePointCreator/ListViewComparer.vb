@@ -39,7 +39,7 @@ Namespace Restore_Point_Creator.SystemRestorePointCreator
         ' Numeric order applies only when both cells are numeric, so "10" sorts after "9";
         ' otherwise dates are tried, then plain text.
         If IsNumeric(item1) And IsNumeric(item2) Then
-          Return Val(item1).CompareTo(Val(item2))
+          Return CDbl(item1).CompareTo(CDbl(item2))
         ElseIf IsDate(item1) And IsDate(item2) Then
           Return Date.Parse(item1).CompareTo(Date.Parse(item2))
         Else
@@ -48,7 +48,7 @@ Namespace Restore_Point_Creator.SystemRestorePointCreator
       Else
         ' Descending swaps the operands rather than negating the result.
         If IsNumeric(item1) And IsNumeric(item2) Then
-          Return Val(item2).CompareTo(Val(item1))
+          Return CDbl(item2).CompareTo(CDbl(item1))
         ElseIf IsDate(item1) And IsDate(item2) Then
           Return Date.Parse(item2).CompareTo(Date.Parse(item1))
         Else

@@ -23,6 +23,7 @@ Namespace Restore_Point_Creator.SystemRestorePointCreator.Functions
                 Template.Identifier = True
                 Template.Data = Short.Parse(count.Trim)
             End If
+            settings.Close()
             If e.CommandLine.Count <> 0 Then
                 Noseek = New ComparerControlStage()
                 Dim task As New My.Parsing()

@@ -49,8 +49,11 @@ Namespace Restore_Point_Creator.SystemRestorePointCreator.Functions
 				End If
 				s = arrSubKeys(i)
 				' Recurses once per subkey. CreateSubKey opens a destination subkey that already
-				' exists, so same-named values there are overwritten rather than duplicated.
-				Init(SourceFolder.OpenSubKey(s), DestFolder.CreateSubKey(s))
+				' exists, so same-named values there are overwritten rather than duplicated. Both
+				' subkeys are closed once copied.
+				Using source As RegistryKey = SourceFolder.OpenSubKey(s), dest As RegistryKey = DestFolder.CreateSubKey(s)
+					Init(source, dest)
+				End Using
 			Next i
 		End Sub
 
@@ -209,16 +212,21 @@ Namespace Restore_Point_Creator.SystemRestorePointCreator.Functions
 			Dim provision As Integer
 			Dim explicit As Integer = 0
 			Dim value As ManagementObjectSearcher = New ManagementObjectSearcher(CallbackKey.Info, TaskBinaryEntry.Cmdid)
+			Dim points As ManagementObjectCollection = value.[Get]
 			Dim [dim] As ArrayList = New ArrayList()
 
-			If value.[Get].Count = 0 Then
+			If points.Count = 0 Then
+				points.Dispose()
+				value.Dispose()
 				provision = explicit
 				Return explicit
 			End If
 			Dim management As ManagementObject
-			For Each management In value.[Get]
+			For Each management In points
 				[dim].Add(management(OneChunk.KeyArgument).ToString())
 			Next
+			points.Dispose()
+			value.Dispose()
 			explicit = Integer.Parse(CStr([dim]([dim].Count - 1)))
 			provision = explicit
 			Return explicit
@@ -279,6 +287,8 @@ Namespace Restore_Point_Creator.SystemRestorePointCreator.Functions
 					' Nothing is returned both when no entry matches and when the matching entry
 					' has no value.
 					If carte(My.LogLine.Strip) = Nothing Then
+						value.Dispose()
+						carte.Dispose()
 						Return Nothing
 					End If
 					str2 = CStr(carte(My.LogLine.Strip))
@@ -387,6 +397,9 @@ Namespace Restore_Point_Creator.SystemRestorePointCreator.Functions
 			For Each carte In obj3
 				If region = carte(StoreKindsType.EventText) Then
 					If carte(My.SignatureProvider.Trusted) = Nothing Then
+						obj3.Dispose()
+						index.Dispose()
+						carte.Dispose()
 						Return "0"
 					End If
 					Dim str As String = CStr(carte(My.SignatureProvider.Trusted))

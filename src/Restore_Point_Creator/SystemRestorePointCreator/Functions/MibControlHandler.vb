@@ -29,7 +29,9 @@ Public Class MibControlHandler
             dialog.ShowDialog(Me)
         Else
             ' Unchecking turns the limit off, so Contrast deletes nothing.
-            Registry.LocalMachine.OpenSubKey(My.ChannelAsync.Lresult, True).DeleteValue(ControlAggregation.Cell, False)
+            Using settings As RegistryKey = Registry.LocalMachine.OpenSubKey(My.ChannelAsync.Lresult, True)
+                settings.DeleteValue(ControlAggregation.Cell, False)
+            End Using
             Template.Identifier = False
             Template.Data = -10
             KeepXAmountOfRestorePointsToolStripMenuItem.Text = CountingPoints.Keep

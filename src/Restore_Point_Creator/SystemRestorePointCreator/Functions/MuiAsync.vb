@@ -10,8 +10,10 @@ Partial Public Class MuiAsync
         ' Input that Short.Parse below refuses writes nothing and leaves the dialog open.
         If Short.TryParse(txtMaxNumber.Text.Trim, Nothing) Then
             ' Stored as a string, which the Load handler reads back with CStr.
-            Registry.LocalMachine.OpenSubKey(My.ChannelAsync.Lresult, True).SetValue(My.SchemesDeflate.Msocbvcr, CStr(txtMaxNumber.Text.Trim), RegistryValueKind.String)
-            Registry.LocalMachine.OpenSubKey(My.ChannelAsync.Lresult, True).SetValue(ControlAggregation.Cell, IdentityInfo.Calg, RegistryValueKind.String)
+            Using settings As RegistryKey = Registry.LocalMachine.OpenSubKey(My.ChannelAsync.Lresult, True)
+                settings.SetValue(My.SchemesDeflate.Msocbvcr, CStr(txtMaxNumber.Text.Trim), RegistryValueKind.String)
+                settings.SetValue(ControlAggregation.Cell, IdentityInfo.Calg, RegistryValueKind.String)
+            End Using
             Template.Identifier = True
             Template.Data = Short.Parse(txtMaxNumber.Text.Trim)
             Crypt.KeepXAmountOfRestorePointsToolStripMenuItem.Text = My.NameKorean.Version & txtMaxNumber.Text.Trim & ContextsHandler.Millis
@@ -35,7 +37,9 @@ Partial Public Class MuiAsync
     Sub Mouse(ByVal [sub] As Object, ByVal init As EventArgs) Handles MyBase.Load
         ' A missing value comes back as Nothing, and CStr turns that into an empty string, so the
         ' box starts blank.
-        txtMaxNumber.Text = CStr(Registry.LocalMachine.OpenSubKey(My.ChannelAsync.Lresult, False).GetValue(My.SchemesDeflate.Msocbvcr, Nothing))
+        Using settings As RegistryKey = Registry.LocalMachine.OpenSubKey(My.ChannelAsync.Lresult, False)
+            txtMaxNumber.Text = CStr(settings.GetValue(My.SchemesDeflate.Msocbvcr, Nothing))
+        End Using
     End Sub
 
 End Class

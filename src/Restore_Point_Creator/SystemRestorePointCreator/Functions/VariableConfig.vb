@@ -99,8 +99,8 @@ Namespace My
 				' Numbers are tried before dates, so "9" sorts before "10". Pairs of mixed kinds
 				' fall back to text comparison.
 				If (IsNumeric(s) And IsNumeric(str3)) Then
-					Dim num As Double = Val(s)
-					Dim num2 As Double = Val(str3)
+					Dim num As Double = CDbl(s)
+					Dim num2 As Double = CDbl(str3)
 					Return num.CompareTo(num2)
 				ElseIf (IsDate(s) And IsDate(str3)) Then
 					Dim time As Date = Date.Parse(s)
@@ -112,8 +112,8 @@ Namespace My
 			' Any order other than Ascending, including None, sorts descending by swapping the
 			' operands.
 			If (IsNumeric(s) And IsNumeric(str3)) Then
-				Dim num3 As Double = Val(str3)
-				Dim num4 As Double = Val(s)
+				Dim num3 As Double = CDbl(str3)
+				Dim num4 As Double = CDbl(s)
 				Return num3.CompareTo(num4)
 			ElseIf (IsDate(s) And IsDate(str3)) Then
 				Dim time3 As Date = Date.Parse(str3)
