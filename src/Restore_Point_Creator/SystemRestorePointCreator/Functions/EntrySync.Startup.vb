@@ -18,10 +18,10 @@ Namespace Restore_Point_Creator.SystemRestorePointCreator.Functions
             AddHandler AppDomain.CurrentDomain.AssemblyResolve, AddressOf Max
             ' The values MuiAsync.Shim writes; the count is used only when it parses as a Short.
             Dim settings As RegistryKey = Registry.LocalMachine.OpenSubKey(My.ChannelAsync.Lresult, False)
-            Dim count As String = CStr(settings.GetValue(My.SchemesDeflate.Msocbvcr, Nothing))
-            If CStr(settings.GetValue(ControlAggregation.Cell, Nothing)) = IdentityInfo.Calg AndAlso Short.TryParse(count, Nothing) Then
+            Dim count As Short
+            If CStr(settings.GetValue(ControlAggregation.Cell, Nothing)) = IdentityInfo.Calg AndAlso Short.TryParse(CStr(settings.GetValue(My.SchemesDeflate.Msocbvcr, Nothing)), count) Then
                 Template.Identifier = True
-                Template.Data = Short.Parse(count.Trim)
+                Template.Data = count
             End If
             settings.Close()
             If e.CommandLine.Count <> 0 Then
