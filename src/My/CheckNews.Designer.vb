@@ -6,11 +6,11 @@ Partial Class CheckNews
     Public WithEvents GroupBox1 As System.Windows.Forms.GroupBox
 
     Public Sub New()
-        Arrange()
+        InitializeComponent()
     End Sub
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Public Sub Arrange()
+    Public Sub InitializeComponent()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.SuspendLayout()
         '

@@ -11,11 +11,11 @@ Partial Class StoreGridDeployment
     Public WithEvents btnSetSize As System.Windows.Forms.Button
 
     Public Sub New()
-        Arrange()
+        InitializeComponent()
     End Sub
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Public Sub Arrange()
+    Public Sub InitializeComponent()
         Me.listDriveLetter = New System.Windows.Forms.ComboBox()
         Me.lblDriveSize = New System.Windows.Forms.Label()
         Me.lblShadowStorage = New System.Windows.Forms.Label()

@@ -8,7 +8,7 @@ Partial Class ViewCollection
 	''' the contents of this method with the code editor.
 	''' </summary>
 	<System.Diagnostics.DebuggerStepThrough()> _
-	Public Sub Parameters()
+	Public Sub InitializeComponent()
 		Me.btnCancel = New System.Windows.Forms.Button
 		Me.btnOK = New System.Windows.Forms.Button
 		Me.txtMaxNumber = New System.Windows.Forms.TextBox
@@ -70,7 +70,7 @@ Partial Class ViewCollection
 		Me.PerformLayout()
 
 	End Sub
-	Public [Date] As System.ComponentModel.IContainer
+	Public components As System.ComponentModel.IContainer
 	Public WithEvents btnCancel As System.Windows.Forms.Button
 	Public WithEvents btnOK As System.Windows.Forms.Button
 	Public WithEvents txtMaxNumber As System.Windows.Forms.TextBox

@@ -2,7 +2,7 @@ Namespace My
 Public Class ViewCollection
     Public Data As MibControlHandler
     Public Sub New()
-        Parameters()
+        InitializeComponent()
     End Sub
     Public Sub GetCallback(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' If the key is absent, OpenSubKey returns Nothing and this line throws. A missing value

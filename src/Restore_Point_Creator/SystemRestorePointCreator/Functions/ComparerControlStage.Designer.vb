@@ -6,11 +6,11 @@ Partial Class ComparerControlStage
     Public WithEvents Label1 As System.Windows.Forms.Label
 
     Public Sub New()
-        Arrange()
+        InitializeComponent()
     End Sub
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Public Sub Arrange()
+    Public Sub InitializeComponent()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.SuspendLayout()
         '

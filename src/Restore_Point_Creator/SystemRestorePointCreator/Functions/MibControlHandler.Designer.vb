@@ -11,11 +11,11 @@ Partial Class MibControlHandler
     Public WithEvents ManageShadowStorageToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
     Public Sub New()
-        Arrange()
+        InitializeComponent()
     End Sub
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Public Sub Arrange()
+    Public Sub InitializeComponent()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.OptionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.KeepXAmountOfRestorePointsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()

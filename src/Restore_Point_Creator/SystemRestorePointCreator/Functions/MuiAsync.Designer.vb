@@ -7,7 +7,7 @@ Partial Class MuiAsync
     Inherits System.Windows.Forms.Form
 
     'Required by the Windows Form Designer
-    Public Gdi As IContainer
+    Public components As IContainer
 
     Public WithEvents btnCancel As System.Windows.Forms.Button
     Public WithEvents btnOK As System.Windows.Forms.Button
@@ -15,14 +15,14 @@ Partial Class MuiAsync
     Public WithEvents Label1 As System.Windows.Forms.Label
 
     Public Sub New()
-        Internal()
+        InitializeComponent()
     End Sub
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Public Sub Internal()
+    Public Sub InitializeComponent()
         Me.btnCancel = New System.Windows.Forms.Button()
         Me.btnOK = New System.Windows.Forms.Button()
         Me.txtMaxNumber = New System.Windows.Forms.TextBox()

@@ -6,7 +6,7 @@ Partial Class StringHandler
     Inherits System.Windows.Forms.Form
 
     'Required by the Windows Form Designer
-    Public None As System.ComponentModel.IContainer
+    Public components As System.ComponentModel.IContainer
 
     Public WithEvents txtStackTrace As System.Windows.Forms.TextBox
     Public WithEvents Label1 As System.Windows.Forms.Label
@@ -21,16 +21,16 @@ Partial Class StringHandler
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     Public Sub New()
-        Changed()
+        InitializeComponent()
     End Sub
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Public Sub Changed()
-        Me.None = New System.ComponentModel.Container()
+    Public Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
         Me.txtStackTrace = New System.Windows.Forms.TextBox()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.lblHeader = New System.Windows.Forms.Label()
-        Me.Timer1 = New System.Windows.Forms.Timer(Me.None)
+        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.LinkLabel1 = New System.Windows.Forms.LinkLabel()
