@@ -9,7 +9,7 @@ Namespace Restore_Point_Creator.SystemRestorePointCreator.Functions
 Public Module Window
     ''' <summary>
     ''' The index is the only link between a name and its text. Every index in this file and in
-    ''' _End.vb is even, is used once, and rises from one module to the next: 652 here, then 714.
+    ''' My/Texts.vb is even, is used once, and rises from one module to the next: 652 here, then 714.
     ''' Reusing an index gives two names the same text. The field is not ReadOnly, so an assignment
     ''' anywhere changes it for every reader.
     ''' </summary>
