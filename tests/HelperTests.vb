@@ -6,16 +6,16 @@ Imports Microsoft.Win32
 Public Class HelperTests
 
     <Fact>
-    Public Sub ConfigScalesByTiersOf1024()
-        Assert.Equal("1024" & My.IdentityInternal.Prov, Functions.Config(1024))
-        Assert.Equal(CStr(1.5) & StreamingCellHandler.Access, Functions.Config(1536))
-        Assert.Equal(CStr(2.25) & My.MaxEntryBind.Cxiconspacing, Functions.Config(2415919104L))
-        Assert.Equal(My.PermissionFinderResult.Box, Functions.Config(Long.MaxValue))
+    Public Sub FormatSizeScalesByTiersOf1024()
+        Assert.Equal("1024" & My.IdentityInternal.Prov, Functions.FormatSize(1024))
+        Assert.Equal(CStr(1.5) & StreamingCellHandler.Access, Functions.FormatSize(1536))
+        Assert.Equal(CStr(2.25) & My.MaxEntryBind.Cxiconspacing, Functions.FormatSize(2415919104L))
+        Assert.Equal(My.PermissionFinderResult.Box, Functions.FormatSize(Long.MaxValue))
     End Sub
 
     <Fact>
-    Public Sub InitCopiesValuesWithTheirKindsAndNestedSubkeys()
-        Dim root As RegistryKey = Registry.CurrentUser.CreateSubKey("InitTest")
+    Public Sub CopyRegistryKeyCopiesValuesWithTheirKindsAndNestedSubkeys()
+        Dim root As RegistryKey = Registry.CurrentUser.CreateSubKey("CopyRegistryKeyTest")
         Try
             Dim source As RegistryKey = root.CreateSubKey("Source")
             source.SetValue("Name", "text", RegistryValueKind.String)
@@ -23,7 +23,7 @@ Public Class HelperTests
             source.SetValue("Lines", New String() {"a", "b"}, RegistryValueKind.MultiString)
             source.CreateSubKey("Inner").CreateSubKey("Deeper").SetValue("Bytes", New Byte() {1, 2}, RegistryValueKind.Binary)
             Dim target As RegistryKey = root.CreateSubKey("Target")
-            Functions.Init(source, target)
+            Functions.CopyRegistryKey(source, target)
             Assert.Equal("text", target.GetValue("Name"))
             Assert.Equal(RegistryValueKind.DWord, target.GetValueKind("Number"))
             Assert.Equal(42, target.GetValue("Number"))
@@ -32,12 +32,12 @@ Public Class HelperTests
             Assert.Equal(RegistryValueKind.Binary, deeper.GetValueKind("Bytes"))
             Assert.Equal(New Byte() {1, 2}, deeper.GetValue("Bytes"))
         Finally
-            Registry.CurrentUser.DeleteSubKeyTree("InitTest")
+            Registry.CurrentUser.DeleteSubKeyTree("CopyRegistryKeyTest")
         End Try
     End Sub
 
     <Fact>
-    Public Sub PageFitsAndCentresWideAndTallImages()
+    Public Sub ResizeImageFitsAndCentresWideAndTallImages()
         Using wide As New Bitmap(400, 200), tall As New Bitmap(200, 400)
             Using g As Graphics = Graphics.FromImage(wide)
                 g.Clear(Color.Red)
@@ -46,12 +46,12 @@ Public Class HelperTests
                 g.Clear(Color.Red)
             End Using
             ' 400x200 into 100x100 is 100x50 from y 25; 200x400 is 50x100 from x 25.
-            Dim fitted As Bitmap = Functions.Page(wide, 100, 100)
+            Dim fitted As Bitmap = Functions.ResizeImage(wide, 100, 100)
             Assert.Equal(0, fitted.GetPixel(50, 20).A)
             Assert.Equal(Color.Red.ToArgb(), fitted.GetPixel(50, 30).ToArgb())
             Assert.Equal(Color.Red.ToArgb(), fitted.GetPixel(50, 70).ToArgb())
             Assert.Equal(0, fitted.GetPixel(50, 80).A)
-            fitted = Functions.Page(tall, 100, 100)
+            fitted = Functions.ResizeImage(tall, 100, 100)
             Assert.Equal(0, fitted.GetPixel(20, 50).A)
             Assert.Equal(Color.Red.ToArgb(), fitted.GetPixel(30, 50).ToArgb())
             Assert.Equal(Color.Red.ToArgb(), fitted.GetPixel(70, 50).ToArgb())
@@ -96,11 +96,11 @@ Public Class HelperTests
     End Sub
 
     <Fact>
-    Public Sub AutoEndsTheProcessAndReturnsOnceItHasExited()
+    Public Sub KillProcessEndsTheProcessAndReturnsOnceItHasExited()
         Dim child As Process = Process.Start(New ProcessStartInfo("sleep", "30") With {.UseShellExecute = False})
-        Functions.Auto(child.Id)
+        Functions.KillProcess(child.Id)
         Assert.True(child.WaitForExit(5000))
         ' What a retry meets when the process exits after the query still listed it.
-        Functions.Auto(child.Id)
+        Functions.KillProcess(child.Id)
     End Sub
 End Class

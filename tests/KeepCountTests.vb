@@ -1,7 +1,7 @@
 Imports Microsoft.Win32
 
 ''' <summary>
-''' Keep X restore points: the main window's item, MuiAsync, and Template.Data that Contrast reads.
+''' Keep X restore points: the main window's item, MuiAsync, and Template.Data that RemoveSurplusPoints reads.
 ''' </summary>
 Public Class KeepCountTests
     Implements IDisposable

@@ -19,11 +19,11 @@ Public Class WindowTests
     End Sub
 
     <Fact>
-    Public Sub ANewPointIsMadeThroughValidatingWhichNeedsWindowsCom()
+    Public Sub ANewPointIsMadeThroughSetRestorePointWhichNeedsWindowsCom()
         ' GetObject of the restore moniker has no COM server here.
         Dim program As New StartedProgram()
         Dim failure As Exception = Assert.ThrowsAny(Of Exception)(Sub() program.Get(False, "before the update"))
-        Assert.Contains("Functions.Validating", failure.StackTrace)
+        Assert.Contains("Functions.SetRestorePoint", failure.StackTrace)
     End Sub
 
     <Fact>

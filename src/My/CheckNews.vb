@@ -11,14 +11,14 @@ Public Class CheckNews
             If drive.IsReady Then
                 Dim top As Integer = 20 + row * 75
                 Dim used As Long = drive.TotalSize - drive.TotalFreeSpace
-                Dim space As EventAsync = Functions.Size(Functions.Events(drive.Name.TrimEnd(IO.Path.DirectorySeparatorChar)))
+                Dim space As EventAsync = Functions.ShadowStorage(Functions.VolumeOf(drive.Name.TrimEnd(IO.Path.DirectorySeparatorChar)))
                 Dim popup As New GroupPopup()
                 popup.Only = Me
                 popup.Ref = New Label() With {.AutoSize = True, .Location = New System.Drawing.Point(10, top), .Text = String.Format(UsageDrive.Marker, drive.Name, drive.VolumeLabel)}
-                popup.Failure = New Label() With {.AutoSize = True, .Location = New System.Drawing.Point(10, top + 18), .Text = String.Format(UsageTotal.Whole, Functions.Config(drive.TotalSize))}
-                popup.Max = New Label() With {.AutoSize = True, .Location = New System.Drawing.Point(150, top + 18), .Text = String.Format(UsageFree.Vacant, Functions.Config(drive.TotalFreeSpace))}
-                popup.Scheme = New Label() With {.AutoSize = True, .Location = New System.Drawing.Point(290, top + 18), .Text = String.Format(UsageTaken.Occupied, Functions.Config(used))}
-                popup.Box = New Label() With {.AutoSize = True, .Location = New System.Drawing.Point(10, top + 36), .Text = String.Format(UsageShadow.Reserve, Functions.Config(space.UsedSpace), Functions.Config(space.MaxSpace))}
+                popup.Failure = New Label() With {.AutoSize = True, .Location = New System.Drawing.Point(10, top + 18), .Text = String.Format(UsageTotal.Whole, Functions.FormatSize(drive.TotalSize))}
+                popup.Max = New Label() With {.AutoSize = True, .Location = New System.Drawing.Point(150, top + 18), .Text = String.Format(UsageFree.Vacant, Functions.FormatSize(drive.TotalFreeSpace))}
+                popup.Scheme = New Label() With {.AutoSize = True, .Location = New System.Drawing.Point(290, top + 18), .Text = String.Format(UsageTaken.Occupied, Functions.FormatSize(used))}
+                popup.Box = New Label() With {.AutoSize = True, .Location = New System.Drawing.Point(10, top + 36), .Text = String.Format(UsageShadow.Reserve, Functions.FormatSize(space.UsedSpace), Functions.FormatSize(space.MaxSpace))}
                 popup.Controllers = New LinkLabel() With {.AutoSize = True, .Location = New System.Drawing.Point(290, top + 36), .Text = UsageManage.Adjuster}
                 popup.Already = New Tom.SmoothProgressBar() With {.Location = New System.Drawing.Point(430, top), .Size = New System.Drawing.Size(150, 16), .Value = CInt(used * 100 \ drive.TotalSize)}
                 popup.Cert = New Tom.SmoothProgressBar() With {.Location = New System.Drawing.Point(430, top + 36), .Size = New System.Drawing.Size(150, 16)}

@@ -11,7 +11,7 @@ Public Class TopStack
     Public [Auto] As Restore_Point_Creator.SystemRestorePointCreator.Functions.ComparerControlStage
 
     ''' <summary>
-    ''' Turns the size box into a byte count, formats the drive if Spin says it must, applies the
+    ''' Turns the size box into a byte count, formats the drive if HasShadowStorage says it must, applies the
     ''' size, then refreshes the form.
     ''' </summary>
     Sub [Get]()
@@ -36,7 +36,7 @@ Public Class TopStack
             final = value * total
         End If
         ' If no unit matched, final is still 0 and 0 is what gets applied below.
-        If Restore_Point_Creator.SystemRestorePointCreator.Functions.Functions.Spin(Element.listDriveLetter.Text) = False Then
+        If Restore_Point_Creator.SystemRestorePointCreator.Functions.Functions.HasShadowStorage(Element.listDriveLetter.Text) = False Then
             'format drive
             Dim dl = Element.listDriveLetter.Text
             If Environment.OSVersion.ToString.Contains(ItemSumView.Clsctx) Then
@@ -58,7 +58,7 @@ Public Class TopStack
             End If
         End If
         'apply
-        Restore_Point_Creator.SystemRestorePointCreator.Functions.Functions.Synchronized(Element.listDriveLetter.Text, final)
+        Restore_Point_Creator.SystemRestorePointCreator.Functions.Functions.SetShadowStorageSize(Element.listDriveLetter.Text, final)
         'reload infos
         Element.GetBbox()
         [Auto].Format = True
@@ -79,7 +79,7 @@ Public Class AceRegistryAttribute
     Sub Dark()
         'reload infos
         Proxy.GetBbox()
-        Proxy.lblDriveSize.Text = String.Format(Sizing.Len, Restore_Point_Creator.SystemRestorePointCreator.Functions.Functions.Config(Proxy.GetOndblclick(Proxy.listDriveLetter.Text)), Proxy.listDriveLetter.Text.Trim())
+        Proxy.lblDriveSize.Text = String.Format(Sizing.Len, Restore_Point_Creator.SystemRestorePointCreator.Functions.Functions.FormatSize(Proxy.GetOndblclick(Proxy.listDriveLetter.Text)), Proxy.listDriveLetter.Text.Trim())
         Proxy.btnSetSize.Text = String.Format(RadioSetupEvents.HandleCells, Proxy.listDriveLetter.Text)
         Proxy.btnSetSize.Enabled = True
         From.Format = True
@@ -108,7 +108,7 @@ Public Class CommandString
                 Task.Day.GetBbox()
                 ' Shows the formatted total size of the selected drive along with its trimmed
                 ' letter.
-                Task.Day.lblDriveSize.Text = String.Format(Sizing.Len, Restore_Point_Creator.SystemRestorePointCreator.Functions.Functions.Config(Task.Day.GetOndblclick(Task.Day.listDriveLetter.Text)), Task.Day.listDriveLetter.Text.Trim())
+                Task.Day.lblDriveSize.Text = String.Format(Sizing.Len, Restore_Point_Creator.SystemRestorePointCreator.Functions.Functions.FormatSize(Task.Day.GetOndblclick(Task.Day.listDriveLetter.Text)), Task.Day.listDriveLetter.Text.Trim())
                 Task.Day.btnSetSize.Text = String.Format(RadioSetupEvents.HandleCells, Task.Day.listDriveLetter.Text)
                 Task.Day.btnSetSize.Enabled = True
                 Exit For
@@ -150,7 +150,7 @@ Public Class DeleteEnumMenu
         Dim owner As MibControlHandler = Code
         Dim driveLetter As String = Left
         Try
-            Dim space As EventAsync = Functions.Size(Functions.Events(driveLetter))
+            Dim space As EventAsync = Functions.ShadowStorage(Functions.VolumeOf(driveLetter))
             Dim totalSize As Long = 0
             For Each drive As DriveInfo In My.Computer.FileSystem.Drives
                 If drive.RootDirectory.ToString().Replace(InfoDialog.EventMulticodepage, My.Property.Owner) = driveLetter Then
@@ -180,12 +180,12 @@ Public Class DeleteEnumMenu
                 owner.Transport(driveLetter)
                 Exit Sub
             End If
-            Functions.Synchronized(driveLetter, newSize)
+            Functions.SetShadowStorageSize(driveLetter, newSize)
             Dim message As New StringBuilder()
             message.AppendLine(EditorCode.StyleAscii)
             message.AppendLine()
-            message.AppendLine(UnmanagedZip.Headers & Functions.Config(currentSize))
-            message.AppendLine(SetMetadata.CurrentHandle & Functions.Config(newSize))
+            message.AppendLine(UnmanagedZip.Headers & Functions.FormatSize(currentSize))
+            message.AppendLine(SetMetadata.CurrentHandle & Functions.FormatSize(newSize))
             message.AppendLine(note)
             MsgBox(message.ToString().Trim(), MsgBoxStyle.Information, owner.Text)
         Catch ex As Exception

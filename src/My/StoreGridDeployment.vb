@@ -66,8 +66,8 @@ Public Class StoreGridDeployment
     ''' Shows the selected drive's shadow storage: used, allocated and maximum size.
     ''' </summary>
     Public Sub GetBbox()
-        Dim space As EventAsync = Functions.Size(Functions.Events(listDriveLetter.Text))
-        lblShadowStorage.Text = String.Format(StorageFigures.Spread, Functions.Config(space.UsedSpace), Functions.Config(space.AllocatedSpace), Functions.Config(space.MaxSpace))
+        Dim space As EventAsync = Functions.ShadowStorage(Functions.VolumeOf(listDriveLetter.Text))
+        lblShadowStorage.Text = String.Format(StorageFigures.Spread, Functions.FormatSize(space.UsedSpace), Functions.FormatSize(space.AllocatedSpace), Functions.FormatSize(space.MaxSpace))
     End Sub
 
     Sub Released(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed

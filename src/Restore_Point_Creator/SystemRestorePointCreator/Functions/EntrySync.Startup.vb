@@ -44,15 +44,15 @@ Namespace Restore_Point_Creator.SystemRestorePointCreator.Functions
         ''' </summary>
         Public Sub [Get](ByVal showErrors As Boolean, ByVal description As String)
             Dim sequence As Long = 0
-            Dim lastPoint As Integer = Functions.Resolve()
+            Dim lastPoint As Integer = Functions.LastRestorePoint()
             Dim restorePointType As Functions.RestoreType = Functions.RestoreType.WindowsType
             If Environment.OSVersion.ToString().Contains(My.ItemSumView.Clsctx) Then
                 restorePointType = Functions.RestoreType.Checkpoint
             End If
-            Dim result As Integer = Functions.Validating(description, restorePointType, sequence)
-            Functions.Contrast()
+            Dim result As Integer = Functions.SetRestorePoint(description, restorePointType, sequence)
+            Functions.RemoveSurplusPoints()
             If Noseek IsNot Nothing Then
-                While result = 0 AndAlso Functions.Resolve() = lastPoint
+                While result = 0 AndAlso Functions.LastRestorePoint() = lastPoint
                     Threading.Thread.Sleep(500)
                 End While
                 Noseek.Invoke(New MethodInvoker(Sub()

@@ -26,7 +26,7 @@ Namespace Restore_Point_Creator.SystemRestorePointCreator.Functions
 		''' <param name="DestFolder">
 		''' 	The registry key to copy into
 		''' </param>
-		Public Sub Init(ByVal SourceFolder As RegistryKey, ByVal DestFolder As RegistryKey)
+		Public Sub CopyRegistryKey(ByVal SourceFolder As RegistryKey, ByVal DestFolder As RegistryKey)
 			Dim s As String
 			Dim arrSubValues As String() = SourceFolder.GetValueNames()
 			Dim i As Integer
@@ -52,7 +52,7 @@ Namespace Restore_Point_Creator.SystemRestorePointCreator.Functions
 				' exists, so same-named values there are overwritten rather than duplicated. Both
 				' subkeys are closed once copied.
 				Using source As RegistryKey = SourceFolder.OpenSubKey(s), dest As RegistryKey = DestFolder.CreateSubKey(s)
-					Init(source, dest)
+					CopyRegistryKey(source, dest)
 				End Using
 			Next i
 		End Sub
@@ -61,8 +61,7 @@ Namespace Restore_Point_Creator.SystemRestorePointCreator.Functions
 
 #Region "Restore Type"
 		''' <summary>
-		''' The numbers are not contiguous, and Set switches on the same numbers, so a change here
-		''' must be matched there.
+		''' The numbers are not contiguous. RestoreTypeName has a text for each of these types.
 		''' </summary>
 		Public Enum RestoreType
 			ApplicationInstall = 0
@@ -80,36 +79,36 @@ Namespace Restore_Point_Creator.SystemRestorePointCreator.Functions
 		''' <summary>
 		''' Any number not listed, including ones outside RestoreType, gets the fallback text.
 		''' </summary>
-		Public Function [Set](ByVal value As Integer) As String
+		Public Function RestoreTypeName(ByVal value As Integer) As String
 			Select Case value
-				Case 0
+				Case RestoreType.ApplicationInstall
 					Return My.TypeCounterSum.Element
 
-				Case 1
+				Case RestoreType.ApplicationUninstall
 					Return My.ModeData.Static
 
-				Case 6
+				Case RestoreType.Restore
 					Return My.DescriptorChanged.Largeicon
 
-				Case 7
+				Case RestoreType.Checkpoint
 					Return LocalWorker.Count
 
-				Case 10
+				Case RestoreType.DeviceDriverInstall
 					Return PropertyFramework.Security
 
-				Case 11
+				Case RestoreType.FirstRun
 					Return TransformTypeCng.Body
 
-				Case 12
+				Case RestoreType.ModifySettings
 					Return My.ServiceHelloSplit.Parent
 
-				Case 13
+				Case RestoreType.CancelledOperation
 					Return StoreEventReplacement.Full
 
-				Case 14
+				Case RestoreType.BackupRecovery
 					Return My.EntryData.EntryFallback
 
-				Case 16
+				Case RestoreType.WindowsType
 					Return PickupRecipient.Null
 
 				Case Else
@@ -119,7 +118,7 @@ Namespace Restore_Point_Creator.SystemRestorePointCreator.Functions
 		End Function
 #End Region
 
-		Public Sub Contrast()
+		Public Sub RemoveSurplusPoints()
 			' -10 is the default of Template.Data and turns this cleanup off entirely.
 			If Template.Data <> -10 Then
 				Dim count As Short
@@ -132,63 +131,52 @@ Namespace Restore_Point_Creator.SystemRestorePointCreator.Functions
 						count = 0
 					End If
 					If count <> 0 Then
-						Dim Management As ManagementObject
+						Dim point As ManagementObject
 						' Points are removed in the order the query returns them, stopping as soon
 						' as the surplus reaches zero.
-						For Each Management In searcher.Get
+						For Each point In searcher.Get
 							If count = 0 Then
 								Exit For
 							End If
 							count = CShort(count - 1)
 							' The sequence number is read as text and parsed, so a non-numeric
 							' value throws here.
-							SRRemoveRestorePoint(Integer.Parse(CStr(Management(OneChunk.KeyArgument))))
+							SRRemoveRestorePoint(Integer.Parse(CStr(point(OneChunk.KeyArgument))))
 						Next
 					End If
 				End If
 				searcher.Dispose()
-				searcher = Nothing
 			End If
 		End Sub
 
 
-		Public Sub Auto(ByVal style As Integer)
-			Dim ID As Integer
-			ID = style
+		Public Sub KillProcess(ByVal processId As Integer)
 			' Kill only requests termination. The check below repeats until the process no longer
 			' appears in the WMI query; a process that has already exited ends the wait.
 			Try
-				Process.GetProcessById(ID).Kill()
+				Process.GetProcessById(processId).Kill()
 			Catch ex As ArgumentException
 				Return
 			End Try
 			' Each retry kills again and waits another 100 ms before querying, so the recursion
 			' does not spin without pause.
 			Thread.Sleep(100)
-			Dim processId As Integer = ID
 			Dim search As ManagementObjectSearcher = New ManagementObjectSearcher(AssemblyParse.NameGrid, String.Format(My.EventSortName.Transition, processId))
-			Dim stillRunning As Integer
 			If search.[Get].Count = 0 Then
 				search.Dispose()
-				stillRunning = 0
 			Else
 				search.Dispose()
-				stillRunning = 1
-			End If
-			If stillRunning <> 0 Then
-				Auto(style)
+				KillProcess(processId)
 			End If
 		End Sub
 
-		Public Function Validating(ByVal Descr As String, ByVal v As Functions.RestoreType, ByRef Ok As Long) As Integer
-			Dim createandRun As Object
-			createandRun = GetObject(My.NumericSingleSettings.Columns)
-			Dim args As Object() = {Descr, v, 100}
-			Dim Culturetype As Object = CallByName(createandRun, My.EventScreen.State, CallType.Get, args)
-			Dim result As Short = CShort(Culturetype)
-			' Resolve returns the last listed point, so it is called after the creation call to
-			' pick up the new point.
-			Ok = Resolve()
+		Public Function SetRestorePoint(ByVal description As String, ByVal pointType As Functions.RestoreType, ByRef sequence As Long) As Integer
+			Dim restore As Object = GetObject(My.NumericSingleSettings.Columns)
+			Dim args As Object() = {description, pointType, 100}
+			Dim result As Short = CShort(CallByName(restore, My.EventScreen.State, CallType.Get, args))
+			' LastRestorePoint returns the last listed point, so it is called after the creation
+			' call to pick up the new point.
+			sequence = LastRestorePoint()
 			Return result
 		End Function
 
@@ -208,34 +196,29 @@ Namespace Restore_Point_Creator.SystemRestorePointCreator.Functions
 		''' Returns the sequence number of the last point the query yields, or 0 when it yields
 		''' none.
 		''' </summary>
-		Public Function Resolve() As Integer
-			Dim provision As Integer
-			Dim explicit As Integer = 0
-			Dim value As ManagementObjectSearcher = New ManagementObjectSearcher(CallbackKey.Info, TaskBinaryEntry.Cmdid)
-			Dim points As ManagementObjectCollection = value.[Get]
-			Dim [dim] As ArrayList = New ArrayList()
+		Public Function LastRestorePoint() As Integer
+			Dim searcher As ManagementObjectSearcher = New ManagementObjectSearcher(CallbackKey.Info, TaskBinaryEntry.Cmdid)
+			Dim points As ManagementObjectCollection = searcher.[Get]
+			Dim numbers As ArrayList = New ArrayList()
 
 			If points.Count = 0 Then
 				points.Dispose()
-				value.Dispose()
-				provision = explicit
-				Return explicit
+				searcher.Dispose()
+				Return 0
 			End If
-			Dim management As ManagementObject
-			For Each management In points
-				[dim].Add(management(OneChunk.KeyArgument).ToString())
+			Dim point As ManagementObject
+			For Each point In points
+				numbers.Add(point(OneChunk.KeyArgument).ToString())
 			Next
 			points.Dispose()
-			value.Dispose()
-			explicit = Integer.Parse(CStr([dim]([dim].Count - 1)))
-			provision = explicit
-			Return explicit
+			searcher.Dispose()
+			Return Integer.Parse(CStr(numbers(numbers.Count - 1)))
 		End Function
 #Region "Resize an image"
 		''' <summary>
 		''' Resizes an image to fit the given size, keeping its aspect ratio
 		''' </summary>
-		Public Function Page(ByVal ImgToResize As Bitmap, ByVal nWidth As Integer, ByVal nHeight As Integer) As Bitmap
+		Public Function ResizeImage(ByVal ImgToResize As Bitmap, ByVal nWidth As Integer, ByVal nHeight As Integer) As Bitmap
 			Dim nBmp = New Bitmap(nWidth, nHeight, Drawing.Imaging.PixelFormat.Format32bppArgb)
 			' Example: 400x200 into 100x100 gives ratios 2 and 1, so the height becomes
 			' floor(0.5*100)=50 and StartY becomes 25. The image is centred, with the unused bands
@@ -277,7 +260,7 @@ Namespace Restore_Point_Creator.SystemRestorePointCreator.Functions
 		Public Function Before(ByVal plugins As String) As String
 			Dim carte As ManagementObject
 			plugins = plugins.ToUpper
-			Dim str As String = Events(plugins)
+			Dim str As String = VolumeOf(plugins)
 			Dim value As ManagementObjectSearcher = New ManagementObjectSearcher(AssemblyParse.NameGrid, NameCollectionBrush.Close)
 			Dim str2 As String
 			For Each carte In value.[Get]
@@ -307,47 +290,44 @@ Namespace Restore_Point_Creator.SystemRestorePointCreator.Functions
 		''' Scales by steps of 1024 with two decimals. For example, 1536 gives "1.5" followed by the
 		''' second-tier suffix. CStr uses the current culture's decimal separator.
 		''' </summary>
-		Public Function Config(ByVal modules As Long) As String
-			Dim str As String
-			Dim str2 As String
-			Dim num1 As Long = modules
+		Public Function FormatSize(ByVal bytes As Long) As String
+			Dim number As String
+			Dim unit As String
 			' Each upper bound is inclusive, so exactly 1024 stays in the first tier as "1024".
 			' Negative counts also land here unchanged.
-			If modules <= 1024.0R Then
-				str = CStr(num1)
-				str2 = My.IdentityInternal.Prov
-			ElseIf num1 > 1024.0R And modules <= 1048576.0R Then
-				str = CStr(Math.Round((modules / 1024.0R), 2))
-				str2 = StreamingCellHandler.Access
+			If bytes <= 1024.0R Then
+				number = CStr(bytes)
+				unit = My.IdentityInternal.Prov
+			ElseIf bytes > 1024.0R And bytes <= 1048576.0R Then
+				number = CStr(Math.Round((bytes / 1024.0R), 2))
+				unit = StreamingCellHandler.Access
 			Else
-				Dim num2 As Long = modules
-				If modules > 1048576.0R And modules <= 1073741824.0R Then
-					str = CStr(Math.Round((num2 / 1048576.0R), 2))
-					str2 = My.HistoryDocument.Tls
-				ElseIf num2 > 1073741824.0R And modules <= 1099511627776.0R Then
-					str = CStr(Math.Round((modules / 1073741824.0R), 2))
-					str2 = My.MaxEntryBind.Cxiconspacing
+				If bytes > 1048576.0R And bytes <= 1073741824.0R Then
+					number = CStr(Math.Round((bytes / 1048576.0R), 2))
+					unit = My.HistoryDocument.Tls
+				ElseIf bytes > 1073741824.0R And bytes <= 1099511627776.0R Then
+					number = CStr(Math.Round((bytes / 1073741824.0R), 2))
+					unit = My.MaxEntryBind.Cxiconspacing
 				Else
-					Dim num3 As Long = modules
-					If modules > 1099511627776.0R And modules <= 1125899906842624.0R Then
-						str = CStr(Math.Round((num3 / 1099511627776.0R), 2))
-						str2 = Grid.StateExtensions
-					ElseIf num3 > 1125899906842624.0R And modules <= 1152921504606847000.0R Then
-						str = CStr(Math.Round((modules / 1125899906842624.0R), 2))
-						str2 = My.WindowWeb.Misty
+					If bytes > 1099511627776.0R And bytes <= 1125899906842624.0R Then
+						number = CStr(Math.Round((bytes / 1099511627776.0R), 2))
+						unit = Grid.StateExtensions
+					ElseIf bytes > 1125899906842624.0R And bytes <= 1152921504606847000.0R Then
+						number = CStr(Math.Round((bytes / 1125899906842624.0R), 2))
+						unit = My.WindowWeb.Misty
 					Else
 						' Values above the last tier return a fixed text with no number.
 						Return My.PermissionFinderResult.Box
 					End If
 				End If
 			End If
-			Return (str & str2)
+			Return (number & unit)
 		End Function
 
 		''' <summary>
 		''' The shadow storage of a volume; its fields stay empty when the query finds none.
 		''' </summary>
-		Public Function Size(ByVal volume As String) As EventAsync
+		Public Function ShadowStorage(ByVal volume As String) As EventAsync
 			Dim space As New EventAsync()
 			Dim searcher As ManagementObjectSearcher = New ManagementObjectSearcher(AssemblyParse.NameGrid, String.Format(StorageQuery.Shelf, volume))
 			For Each storage As ManagementObject In searcher.Get
@@ -365,8 +345,8 @@ Namespace Restore_Point_Creator.SystemRestorePointCreator.Functions
 		''' <summary>
 		''' Whether the drive's volume has shadow storage.
 		''' </summary>
-		Public Function Spin(ByVal drive As String) As Boolean
-			Dim searcher As ManagementObjectSearcher = New ManagementObjectSearcher(AssemblyParse.NameGrid, String.Format(StorageQuery.Shelf, Events(drive)))
+		Public Function HasShadowStorage(ByVal drive As String) As Boolean
+			Dim searcher As ManagementObjectSearcher = New ManagementObjectSearcher(AssemblyParse.NameGrid, String.Format(StorageQuery.Shelf, VolumeOf(drive)))
 			Dim found As Boolean = searcher.Get.Count <> 0
 			searcher.Dispose()
 			Return found
@@ -375,8 +355,8 @@ Namespace Restore_Point_Creator.SystemRestorePointCreator.Functions
 		''' <summary>
 		''' Sets the maximum size of the drive's shadow storage, in bytes.
 		''' </summary>
-		Public Sub Synchronized(ByVal drive As String, ByVal bytes As Long)
-			Dim searcher As ManagementObjectSearcher = New ManagementObjectSearcher(AssemblyParse.NameGrid, String.Format(StorageQuery.Shelf, Events(drive)))
+		Public Sub SetShadowStorageSize(ByVal drive As String, ByVal bytes As Long)
+			Dim searcher As ManagementObjectSearcher = New ManagementObjectSearcher(AssemblyParse.NameGrid, String.Format(StorageQuery.Shelf, VolumeOf(drive)))
 			For Each storage As ManagementObject In searcher.Get
 				storage(StorageMax.Ceiling) = bytes
 				storage.Put()
@@ -386,33 +366,31 @@ Namespace Restore_Point_Creator.SystemRestorePointCreator.Functions
 		End Sub
 
 		''' <summary>
-		''' Returns "0" both when no entry matches region and when the matching entry's property is
+		''' Returns "0" both when no entry matches the drive and when the matching entry's property is
 		''' empty.
 		''' </summary>
-		Public Function Events(ByVal region As String) As String
-			Dim carte As ManagementObject
-			Dim index As ManagementObjectSearcher = New ManagementObjectSearcher(ExpressionAuditHandler.Cert)
-			Dim obj3 As ManagementObjectCollection = index.Get
+		Public Function VolumeOf(ByVal drive As String) As String
+			Dim entry As ManagementObject
+			Dim searcher As ManagementObjectSearcher = New ManagementObjectSearcher(ExpressionAuditHandler.Cert)
+			Dim entries As ManagementObjectCollection = searcher.Get
 
-			For Each carte In obj3
-				If region = carte(StoreKindsType.EventText) Then
-					If carte(My.SignatureProvider.Trusted) = Nothing Then
-						obj3.Dispose()
-						index.Dispose()
-						carte.Dispose()
+			For Each entry In entries
+				If drive = entry(StoreKindsType.EventText) Then
+					If entry(My.SignatureProvider.Trusted) = Nothing Then
+						entries.Dispose()
+						searcher.Dispose()
+						entry.Dispose()
 						Return "0"
 					End If
-					Dim str As String = CStr(carte(My.SignatureProvider.Trusted))
-					obj3.Dispose()
-					index.Dispose()
-					carte.Dispose()
-					obj3 = Nothing
-					index = Nothing
-					Return str
+					Dim volume As String = CStr(entry(My.SignatureProvider.Trusted))
+					entries.Dispose()
+					searcher.Dispose()
+					entry.Dispose()
+					Return volume
 				End If
 			Next
-			obj3.Dispose()
-			index.Dispose()
+			entries.Dispose()
+			searcher.Dispose()
 			Return "0"
 		End Function
 	End Module

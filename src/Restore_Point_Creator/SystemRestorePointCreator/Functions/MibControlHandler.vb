@@ -28,7 +28,7 @@ Public Class MibControlHandler
             dialog.Icon = Me.Icon
             dialog.ShowDialog(Me)
         Else
-            ' Unchecking turns the limit off, so Contrast deletes nothing.
+            ' Unchecking turns the limit off, so RemoveSurplusPoints deletes nothing.
             Using settings As RegistryKey = Registry.LocalMachine.OpenSubKey(My.ChannelAsync.Lresult, True)
                 settings.DeleteValue(ControlAggregation.Cell, False)
             End Using

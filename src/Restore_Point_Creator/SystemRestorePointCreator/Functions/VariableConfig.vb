@@ -20,7 +20,7 @@ Public Module Template
 		Public Identifier As Boolean = False
 
 		''' <summary>
-		''' -10 means no limit and makes Contrast skip deleting. As Int16, the value cannot exceed
+		''' -10 means no limit and makes RemoveSurplusPoints skip deleting. As Int16, the value cannot exceed
 		''' 32767.
 		''' </summary>
 		Public Data As Int16 = -10
