@@ -22,7 +22,7 @@ Public Class WindowTests
     Public Sub ANewPointIsMadeThroughSetRestorePointWhichNeedsWindowsCom()
         ' GetObject of the restore moniker has no COM server here.
         Dim program As New StartedProgram()
-        Dim failure As Exception = Assert.ThrowsAny(Of Exception)(Sub() program.Get(False, "before the update"))
+        Dim failure As Exception = Assert.ThrowsAny(Of Exception)(Sub() program.CreateRestorePoint(False, "before the update"))
         Assert.Contains("Functions.SetRestorePoint", failure.StackTrace)
     End Sub
 
@@ -32,7 +32,7 @@ Public Class WindowTests
         Dim program As New StartedProgram()
         program.Begin(Nothing, start)
         Assert.False(start.Cancel)
-        Assert.Null(program.Noseek)
+        Assert.Null(program.WaitWindow)
     End Sub
 
     <Fact>

@@ -81,8 +81,8 @@ Namespace My
 
         Public ReadOnly Property Microsoft_Win32_TaskScheduler() As Byte()
             Get
-                ' Max loads these bytes as an assembly, so this resource must hold a complete
-                ' assembly image.
+                ' ResolveAssembly loads these bytes as an assembly, so this resource must hold a
+                ' complete assembly image.
                 Dim obj As Object = [Get]().GetObject(ObjectTimeAggregation.Path, Changed)
                 Return CType(obj, Byte())
             End Get
@@ -132,7 +132,8 @@ Namespace My
 
         Public ReadOnly Property SmoothProgressBar() As Byte()
             Get
-                ' Max also loads these bytes as an assembly when SmoothProgressBar is requested.
+                ' ResolveAssembly also loads these bytes as an assembly when SmoothProgressBar is
+                ' requested.
                 Dim obj As Object = [Get]().GetObject(ViewAndGet.Environment, Changed)
                 Return CType(obj, Byte())
             End Get

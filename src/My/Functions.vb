@@ -279,11 +279,11 @@ End Namespace
 
 Namespace My
 Public Class Parsing
-    Public Permission As Restore_Point_Creator.SystemRestorePointCreator.Functions.EntrySync
-    Public Descr As String
+    Public Application As Restore_Point_Creator.SystemRestorePointCreator.Functions.EntrySync
+    Public Description As String
 
-    Sub Control()
-        Permission.Get(True, Descr)
+    Sub Run()
+        Application.CreateRestorePoint(True, Description)
     End Sub
 End Class
 End Namespace

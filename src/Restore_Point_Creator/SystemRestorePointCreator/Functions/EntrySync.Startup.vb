@@ -11,11 +11,11 @@ Namespace Restore_Point_Creator.SystemRestorePointCreator.Functions
 
         ''' <summary>
         ''' Loads the saved keep-count. With arguments, their text is the description of a new
-        ''' restore point: it is made on another thread while Noseek is shown, and no main window
-        ''' opens.
+        ''' restore point: it is made on another thread while WaitWindow is shown, and no main
+        ''' window opens.
         ''' </summary>
         Sub Begin(ByVal sender As Object, ByVal e As ApplicationServices.StartupEventArgs) Handles Me.Startup
-            AddHandler AppDomain.CurrentDomain.AssemblyResolve, AddressOf Max
+            AddHandler AppDomain.CurrentDomain.AssemblyResolve, AddressOf ResolveAssembly
             ' The values MuiAsync.Shim writes; the count is used only when it parses as a Short.
             Dim settings As RegistryKey = Registry.LocalMachine.OpenSubKey(My.ChannelAsync.Lresult, False)
             Dim count As Short
@@ -25,24 +25,24 @@ Namespace Restore_Point_Creator.SystemRestorePointCreator.Functions
             End If
             settings.Close()
             If e.CommandLine.Count <> 0 Then
-                Noseek = New ComparerControlStage()
+                WaitWindow = New ComparerControlStage()
                 Dim task As New My.Parsing()
-                task.Permission = Me
-                task.Descr = String.Join(" ", e.CommandLine)
-                Dim worker As New Threading.Thread(AddressOf task.Control)
+                task.Application = Me
+                task.Description = String.Join(" ", e.CommandLine)
+                Dim worker As New Threading.Thread(AddressOf task.Run)
                 worker.Start()
-                Noseek.ShowDialog()
-                Noseek.Dispose()
+                WaitWindow.ShowDialog()
+                WaitWindow.Dispose()
                 e.Cancel = True
             End If
         End Sub
 
         ''' <summary>
         ''' Creates a restore point with the given description, then removes the points over the
-        ''' keep-count. While Noseek is up, it waits for the new point, when the creation succeeded,
-        ''' before closing it.
+        ''' keep-count. While WaitWindow is up, it waits for the new point, when the creation
+        ''' succeeded, before closing it.
         ''' </summary>
-        Public Sub [Get](ByVal showErrors As Boolean, ByVal description As String)
+        Public Sub CreateRestorePoint(ByVal showErrors As Boolean, ByVal description As String)
             Dim sequence As Long = 0
             Dim lastPoint As Integer = Functions.LastRestorePoint()
             Dim restorePointType As Functions.RestoreType = Functions.RestoreType.WindowsType
@@ -51,13 +51,13 @@ Namespace Restore_Point_Creator.SystemRestorePointCreator.Functions
             End If
             Dim result As Integer = Functions.SetRestorePoint(description, restorePointType, sequence)
             Functions.RemoveSurplusPoints()
-            If Noseek IsNot Nothing Then
+            If WaitWindow IsNot Nothing Then
                 While result = 0 AndAlso Functions.LastRestorePoint() = lastPoint
                     Threading.Thread.Sleep(500)
                 End While
-                Noseek.Invoke(New MethodInvoker(Sub()
-                                                    Noseek.Format = True
-                                                    Noseek.Close()
+                WaitWindow.Invoke(New MethodInvoker(Sub()
+                                                    WaitWindow.Format = True
+                                                    WaitWindow.Close()
                                                 End Sub))
             End If
             If showErrors AndAlso result <> 0 Then

@@ -9,15 +9,15 @@ Namespace Restore_Point_Creator.SystemRestorePointCreator.Functions
         ''' </summary>
         Public Dtm As String = IO.Path.Combine(New IO.FileInfo(Process.GetCurrentProcess().MainModule.FileName).DirectoryName, FormatsUri.Connect)
 
-        Public Noseek As ComparerControlStage
+        Public WaitWindow As ComparerControlStage
 
         ''' <summary>
         ''' Has the AssemblyResolve handler signature. It serves the two named assemblies from bytes
         ''' stored in resources. Returning Nothing lets resolution of any other assembly fail as it
         ''' normally would.
         ''' </summary>
-        Public Function Max(ByVal value As Object, ByVal context As ResolveEventArgs) As Reflection.Assembly
-            Dim requested As Reflection.AssemblyName = New Reflection.AssemblyName(context.Name)
+        Public Function ResolveAssembly(ByVal sender As Object, ByVal args As ResolveEventArgs) As Reflection.Assembly
+            Dim requested As Reflection.AssemblyName = New Reflection.AssemblyName(args.Name)
             Dim data As Byte()
             If requested.Name = ThumbString.Shadow Then
                 data = CType(My.DataMetadata.Get().GetObject(ThumbString.Shadow, My.DataMetadata.Changed), Byte())
@@ -29,7 +29,7 @@ Namespace Restore_Point_Creator.SystemRestorePointCreator.Functions
             Return Nothing
         End Function
 
-        Public Sub Type()
+        Public Sub WriteTimestamp()
             ' StreamWriter truncates an existing file, so the file only ever holds the latest
             ' timestamp, in current-culture format.
             Dim writer As IO.StreamWriter = New IO.StreamWriter(AuthenticationEncoderAddress.Faggregatable)
@@ -38,9 +38,9 @@ Namespace Restore_Point_Creator.SystemRestorePointCreator.Functions
             writer.Dispose()
         End Sub
 
-        Public Sub Code(ByVal value As Object, ByVal name As ApplicationServices.UnhandledExceptionEventArgs) Handles Me.UnhandledException
+        Public Sub ShowErrorReport(ByVal sender As Object, ByVal e As ApplicationServices.UnhandledExceptionEventArgs) Handles Me.UnhandledException
             ' The report shows the exception's message, its stack trace and its type.
-            GridBrushSoap.Executable(name.Exception.Message, name.Exception.StackTrace, name.Exception.GetType())
+            GridBrushSoap.Executable(e.Exception.Message, e.Exception.StackTrace, e.Exception.GetType())
         End Sub
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
@@ -58,8 +58,8 @@ Namespace Restore_Point_Creator.SystemRestorePointCreator.Functions
             Me.MainForm = My.Forms.MibControlHandler
         End Sub
 
-        Public Sub [GetType]()
-            [Get](True, Operation.Cms)
+        Public Sub CreateRestorePoint()
+            CreateRestorePoint(True, Operation.Cms)
         End Sub
 
     End Class
