@@ -1,7 +1,8 @@
 Imports Microsoft.Win32
 
 ''' <summary>
-''' Keep X restore points: the main window's item, MuiAsync, and Template.Data that RemoveSurplusPoints reads.
+''' Keep X restore points: the main window's item, MuiAsync, and Template.KeepCount that
+''' RemoveSurplusPoints reads.
 ''' </summary>
 Public Class KeepCountTests
     Implements IDisposable
@@ -10,8 +11,8 @@ Public Class KeepCountTests
     Private ReadOnly Dialog As New MuiAsync()
 
     Public Sub New()
-        Template.Identifier = False
-        Template.Data = -10
+        Template.KeepCountEnabled = False
+        Template.KeepCount = -10
         Window.Show()
         Dialog.Crypt = Window
         Dialog.Show()
@@ -23,8 +24,8 @@ Public Class KeepCountTests
         Window.Close()
         ' The values MuiAsync.Shim writes under the machine key.
         Registry.LocalMachine.OpenSubKey(My.ChannelAsync.Lresult, True).DeleteValue(ControlAggregation.Cell, False)
-        Template.Identifier = False
-        Template.Data = -10
+        Template.KeepCountEnabled = False
+        Template.KeepCount = -10
     End Sub
 
     <Fact>
@@ -32,8 +33,8 @@ Public Class KeepCountTests
         Window.KeepXAmountOfRestorePointsToolStripMenuItem.Checked = True
         Dialog.txtMaxNumber.Text = " 12 "
         Dialog.btnOK.PerformClick()
-        Assert.True(Template.Identifier)
-        Assert.Equal(12S, Template.Data)
+        Assert.True(Template.KeepCountEnabled)
+        Assert.Equal(12S, Template.KeepCount)
         Assert.Equal(My.NameKorean.Version & "12" & ContextsHandler.Millis, Window.KeepXAmountOfRestorePointsToolStripMenuItem.Text)
         Assert.False(Dialog.Visible)
     End Sub
@@ -47,8 +48,8 @@ Public Class KeepCountTests
             Dialog.txtMaxNumber.Text = text
             Dialog.btnOK.PerformClick()
             Assert.Equal(saved, settings.GetValue(My.SchemesDeflate.Msocbvcr))
-            Assert.False(Template.Identifier)
-            Assert.Equal(-10S, Template.Data)
+            Assert.False(Template.KeepCountEnabled)
+            Assert.Equal(-10S, Template.KeepCount)
             Assert.True(Dialog.Visible)
         Next
     End Sub
@@ -63,19 +64,19 @@ Public Class KeepCountTests
 
     <Fact>
     Public Sub UncheckingTheItemTurnsTheLimitOff()
-        Template.Identifier = True
-        Template.Data = 5
+        Template.KeepCountEnabled = True
+        Template.KeepCount = 5
         Window.KeepXAmountOfRestorePointsToolStripMenuItem.Checked = True
         Window.KeepXAmountOfRestorePointsToolStripMenuItem.PerformClick()
         Assert.False(Window.KeepXAmountOfRestorePointsToolStripMenuItem.Checked)
-        Assert.False(Template.Identifier)
-        Assert.Equal(-10S, Template.Data)
+        Assert.False(Template.KeepCountEnabled)
+        Assert.Equal(-10S, Template.KeepCount)
     End Sub
 
     <Fact>
     Public Sub TheMainWindowShowsASavedLimit()
-        Template.Identifier = True
-        Template.Data = 7
+        Template.KeepCountEnabled = True
+        Template.KeepCount = 7
         Dim second As MibControlHandler = New MibControlHandler()
         second.Show()
         Assert.True(second.KeepXAmountOfRestorePointsToolStripMenuItem.Checked)

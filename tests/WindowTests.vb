@@ -13,8 +13,8 @@ Public Class WindowTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        If Template.Table IsNot Nothing Then Template.Table.Close()
-        If Template.Version IsNot Nothing Then Template.Version.Close()
+        If Template.StorageWindow IsNot Nothing Then Template.StorageWindow.Close()
+        If Template.DiskUsageWindow IsNot Nothing Then Template.DiskUsageWindow.Close()
         Window.Close()
     End Sub
 
@@ -40,7 +40,7 @@ Public Class WindowTests
         Dim drive As String = StartedProgram.FixedDrives()(0)
         Window.Transport(drive)
         StartedProgram.Pump()
-        Dim storage As My.StoreGridDeployment = Template.Table
+        Dim storage As My.StoreGridDeployment = Template.StorageWindow
         Assert.Equal(drive, storage.listDriveLetter.SelectedItem)
         Assert.True(storage.btnSetSize.Enabled)
         Assert.Equal(New IO.DriveInfo(storage.listDriveLetter.Text & IO.Path.DirectorySeparatorChar).TotalSize, storage.GetOndblclick(drive))
@@ -50,23 +50,23 @@ Public Class WindowTests
         ' Each task closes its please-wait window.
         Assert.Empty(Application.OpenForms.OfType(Of ComparerControlStage)())
         Window.Transport(drive)
-        Assert.Same(storage, Template.Table)
+        Assert.Same(storage, Template.StorageWindow)
         storage.Close()
-        Assert.Null(Template.Table)
+        Assert.Null(Template.StorageWindow)
     End Sub
 
     <Fact>
     Public Sub TheDiskUsageWindowHasARowForEachReadyDriveAndOpensOnce()
         Window.ViewDiskUsageToolStripMenuItem.PerformClick()
-        Dim usage As My.CheckNews = Template.Version
+        Dim usage As My.CheckNews = Template.DiskUsageWindow
         StartedProgram.Pump()
         Dim ready As Integer = IO.DriveInfo.GetDrives().Count(Function(drive) drive.IsReady)
         Assert.Equal(8 * ready, usage.GroupBox1.Controls.Count)
         Assert.Equal(2 * ready, usage.GroupBox1.Controls.OfType(Of Tom.SmoothProgressBar)().Count())
         Window.ViewDiskUsageToolStripMenuItem.PerformClick()
-        Assert.Same(usage, Template.Version)
+        Assert.Same(usage, Template.DiskUsageWindow)
         usage.Close()
-        Assert.Null(Template.Version)
+        Assert.Null(Template.DiskUsageWindow)
     End Sub
 
     <Fact>
@@ -75,7 +75,7 @@ Public Class WindowTests
         For index As Integer = 0 To drives.Length - 1
             Assert.Equal(drives(index), Window.IncreaseShadowStorageToolStripMenuItem.DropDownItems(index).Text)
             Window.ManageShadowStorageToolStripMenuItem.DropDownItems(index).PerformClick()
-            Assert.Equal(drives(index), Template.Table.Allowed)
+            Assert.Equal(drives(index), Template.StorageWindow.Allowed)
         Next
     End Sub
 

@@ -12,11 +12,11 @@ Namespace My
         End Sub
 
         ''' <summary>
-        ''' Try deletes restore points until only LongEvent.Sync remain. While Sync still holds its
-        ''' -10 marker, nothing is deleted.
+        ''' Try deletes restore points until only LongEvent.KeepCount remain. While KeepCount still
+        ''' holds its -10 marker, nothing is deleted.
         ''' </summary>
         Public Sub [Try]()
-            If LongEvent.Sync = -10 Then
+            If LongEvent.KeepCount = -10 Then
                 Exit Sub
             End If
             ' The searcher is disposed at the end, so an exception before that point leaves it
@@ -24,10 +24,10 @@ Namespace My
             Dim oWSPerson2 As New System.Management.ManagementObjectSearcher(CollectionView.Net, Enh.Cache)
             Dim remove As Short
             If oWSPerson2.[Get]().Count <> 0 Then
-                ' Example: 12 points with Sync = 5 gives remove = 7. With Sync = 20 the result is
-                ' -8, which is clamped to 0. With Sync = 0 every point is removed. CShort throws
-                ' OverflowException if the difference leaves the Short range.
-                remove = CShort(oWSPerson2.[Get]().Count - LongEvent.Sync)
+                ' Example: 12 points with KeepCount = 5 gives remove = 7. With KeepCount = 20 the
+                ' result is -8, which is clamped to 0. With KeepCount = 0 every point is removed.
+                ' CShort throws OverflowException if the difference leaves the Short range.
+                remove = CShort(oWSPerson2.[Get]().Count - LongEvent.KeepCount)
                 If remove < 0 Then remove = CShort(0)
                 If remove <> CShort(0) Then
                     Dim ItemRestorePoint As System.Management.ManagementObject

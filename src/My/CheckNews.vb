@@ -46,7 +46,7 @@ Public Class CheckNews
     End Sub
 
     Sub Released(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
-        Template.Version = Nothing
+        Template.DiskUsageWindow = Nothing
     End Sub
 
 End Class

@@ -255,14 +255,14 @@ Public Class Tool
         Dim driveLetter As String = Encoded.RootDirectory.ToString().Replace(InfoDialog.EventMulticodepage, My.Property.Owner)
         ' Only one StoreGridDeployment window at a time: a new one takes the drive through
         ' Allowed, while an open one is handed it through Callback and brought forward.
-        If Template.Table Is Nothing Then
-            Template.Table = New My.StoreGridDeployment()
-            Template.Table.Icon = owner.Icon
-            Template.Table.Allowed = driveLetter
-            Template.Table.Show()
+        If Template.StorageWindow Is Nothing Then
+            Template.StorageWindow = New My.StoreGridDeployment()
+            Template.StorageWindow.Icon = owner.Icon
+            Template.StorageWindow.Allowed = driveLetter
+            Template.StorageWindow.Show()
         Else
-            Template.Table.Callback(driveLetter)
-            Template.Table.BringToFront()
+            Template.StorageWindow.Callback(driveLetter)
+            Template.StorageWindow.BringToFront()
         End If
     End Sub
 

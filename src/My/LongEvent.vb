@@ -1,15 +1,16 @@
 Namespace My
     Public Module LongEvent
-        Public Editing As My.CheckNews
+        Public DiskUsageWindow As My.CheckNews
         Public Pickup As UriSubcategory
-        Public Empty As My.StoreGridDeployment
+        Public StorageWindow As My.StoreGridDeployment
         Public Column As ArgsType
         Public Connections As Boolean = False
-        Public Level As Boolean = False
+        Public KeepCountEnabled As Boolean = False
         ''' <summary>
-        ''' -10 means no keep-count has been chosen yet. Try skips all deletion while Sync holds it.
+        ''' -10 means no keep-count has been chosen yet. Try skips all deletion while KeepCount
+        ''' holds it.
         ''' </summary>
-        Public Sync As Short = -10
+        Public KeepCount As Short = -10
         ''' <summary>
         ''' The regex is compiled once per process and shared by every caller.
         ''' </summary>

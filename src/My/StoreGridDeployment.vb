@@ -71,7 +71,7 @@ Public Class StoreGridDeployment
     End Sub
 
     Sub Released(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
-        Template.Table = Nothing
+        Template.StorageWindow = Nothing
     End Sub
 
 End Class

@@ -17,10 +17,10 @@ Public Class ViewCollection
             ' without it.
             Microsoft.Win32.Registry.LocalMachine.OpenSubKey(CryptMutablesFlags.Managed, True).SetValue(ObjectSetReader.MsocbvcrEvent, txtMaxNumber.Text.Trim(), Microsoft.Win32.RegistryValueKind.String)
             Microsoft.Win32.Registry.LocalMachine.OpenSubKey(CryptMutablesFlags.Managed, True).SetValue(SmuggledEndingTest.Expect, Printdlg.Record, Microsoft.Win32.RegistryValueKind.String)
-            LongEvent.Level = True
+            LongEvent.KeepCountEnabled = True
             With Me
-                ' Setting Sync here makes the next Try keep this many points.
-                LongEvent.Sync = Short.Parse(.txtMaxNumber.Text.Trim())
+                ' Setting KeepCount here makes the next Try keep this many points.
+                LongEvent.KeepCount = Short.Parse(.txtMaxNumber.Text.Trim())
                 .Data.KeepXAmountOfRestorePointsToolStripMenuItem.Text = PerfAttributeXml.Keyid & txtMaxNumber.Text.Trim() & AttributeCallback.Setup
                 .Close()
             End With

@@ -20,8 +20,8 @@ Namespace Restore_Point_Creator.SystemRestorePointCreator.Functions
             Dim settings As RegistryKey = Registry.LocalMachine.OpenSubKey(My.ChannelAsync.Lresult, False)
             Dim count As Short
             If CStr(settings.GetValue(ControlAggregation.Cell, Nothing)) = IdentityInfo.Calg AndAlso Short.TryParse(CStr(settings.GetValue(My.SchemesDeflate.Msocbvcr, Nothing)), count) Then
-                Template.Identifier = True
-                Template.Data = count
+                Template.KeepCountEnabled = True
+                Template.KeepCount = count
             End If
             settings.Close()
             If e.CommandLine.Count <> 0 Then

@@ -119,14 +119,14 @@ Namespace Restore_Point_Creator.SystemRestorePointCreator.Functions
 #End Region
 
 		Public Sub RemoveSurplusPoints()
-			' -10 is the default of Template.Data and turns this cleanup off entirely.
-			If Template.Data <> -10 Then
+			' -10 is the default of Template.KeepCount and turns this cleanup off entirely.
+			If Template.KeepCount <> -10 Then
 				Dim count As Short
 				Dim searcher As ManagementObjectSearcher = New ManagementObjectSearcher(CallbackKey.Info, TaskBinaryEntry.Cmdid)
 				If searcher.Get.Count <> 0 Then
 					' The surplus over the limit is what gets deleted: 12 points with a limit of
 					' 10 gives 2. Below the limit the result is negative and is clamped to 0.
-					count = CShort(searcher.Get.Count - Template.Data)
+					count = CShort(searcher.Get.Count - Template.KeepCount)
 					If count < 0 Then
 						count = 0
 					End If

@@ -5,9 +5,9 @@ Public Class MibControlHandler
 
     Sub Loaded(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         ' The keep-count loaded at start shows as MuiAsync shows a confirmed one.
-        If Template.Identifier Then
+        If Template.KeepCountEnabled Then
             KeepXAmountOfRestorePointsToolStripMenuItem.Checked = True
-            KeepXAmountOfRestorePointsToolStripMenuItem.Text = My.NameKorean.Version & Template.Data & ContextsHandler.Millis
+            KeepXAmountOfRestorePointsToolStripMenuItem.Text = My.NameKorean.Version & Template.KeepCount & ContextsHandler.Millis
         End If
         ' One DeleteEnumMenu per fixed drive backs both of that drive's items.
         For Each drive As IO.DriveInfo In My.Computer.FileSystem.Drives
@@ -32,8 +32,8 @@ Public Class MibControlHandler
             Using settings As RegistryKey = Registry.LocalMachine.OpenSubKey(My.ChannelAsync.Lresult, True)
                 settings.DeleteValue(ControlAggregation.Cell, False)
             End Using
-            Template.Identifier = False
-            Template.Data = -10
+            Template.KeepCountEnabled = False
+            Template.KeepCount = -10
             KeepXAmountOfRestorePointsToolStripMenuItem.Text = CountingPoints.Keep
         End If
     End Sub
@@ -42,12 +42,12 @@ Public Class MibControlHandler
     ''' Only one CheckNews window at a time; an open one is brought forward.
     ''' </summary>
     Sub DiskUsage(ByVal sender As Object, ByVal e As EventArgs) Handles ViewDiskUsageToolStripMenuItem.Click
-        If Template.Version Is Nothing Then
-            Template.Version = New My.CheckNews()
-            Template.Version.Icon = Me.Icon
-            Template.Version.Show()
+        If Template.DiskUsageWindow Is Nothing Then
+            Template.DiskUsageWindow = New My.CheckNews()
+            Template.DiskUsageWindow.Icon = Me.Icon
+            Template.DiskUsageWindow.Show()
         Else
-            Template.Version.BringToFront()
+            Template.DiskUsageWindow.BringToFront()
         End If
     End Sub
 
@@ -55,14 +55,14 @@ Public Class MibControlHandler
     ''' Opens the StoreGridDeployment window for the drive, as Tool.Get does.
     ''' </summary>
     Public Sub Transport(ByVal drive As String)
-        If Template.Table Is Nothing Then
-            Template.Table = New My.StoreGridDeployment()
-            Template.Table.Icon = Me.Icon
-            Template.Table.Allowed = drive
-            Template.Table.Show()
+        If Template.StorageWindow Is Nothing Then
+            Template.StorageWindow = New My.StoreGridDeployment()
+            Template.StorageWindow.Icon = Me.Icon
+            Template.StorageWindow.Allowed = drive
+            Template.StorageWindow.Show()
         Else
-            Template.Table.Callback(drive)
-            Template.Table.BringToFront()
+            Template.StorageWindow.Callback(drive)
+            Template.StorageWindow.BringToFront()
         End If
     End Sub
 

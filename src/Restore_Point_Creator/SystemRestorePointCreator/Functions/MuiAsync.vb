@@ -14,8 +14,8 @@ Partial Public Class MuiAsync
                 settings.SetValue(My.SchemesDeflate.Msocbvcr, CStr(txtMaxNumber.Text.Trim), RegistryValueKind.String)
                 settings.SetValue(ControlAggregation.Cell, IdentityInfo.Calg, RegistryValueKind.String)
             End Using
-            Template.Identifier = True
-            Template.Data = Short.Parse(txtMaxNumber.Text.Trim)
+            Template.KeepCountEnabled = True
+            Template.KeepCount = Short.Parse(txtMaxNumber.Text.Trim)
             Crypt.KeepXAmountOfRestorePointsToolStripMenuItem.Text = My.NameKorean.Version & txtMaxNumber.Text.Trim & ContextsHandler.Millis
             Me.Close()
         End If

@@ -17,19 +17,19 @@ Public Module Template
 		''' </summary>
 		Public Result As Regex = New Regex(AvailabilityEvent.Member, RegexOptions.IgnoreCase Or RegexOptions.Compiled)
 
-		Public Identifier As Boolean = False
+		Public KeepCountEnabled As Boolean = False
 
 		''' <summary>
 		''' -10 means no limit and makes RemoveSurplusPoints skip deleting. As Int16, the value cannot exceed
 		''' 32767.
 		''' </summary>
-		Public Data As Int16 = -10
+		Public KeepCount As Int16 = -10
 
-		Public Version As My.CheckNews
+		Public DiskUsageWindow As My.CheckNews
 
 		Public Sent As UriSubcategory
 
-		Public Table As My.StoreGridDeployment
+		Public StorageWindow As My.StoreGridDeployment
 
 		Public Buffer As ArgsType
 
