@@ -14,7 +14,7 @@ Public Class KeepCountTests
         Template.KeepCountEnabled = False
         Template.KeepCount = -10
         Window.Show()
-        Dialog.Crypt = Window
+        Dialog.MainWindow = Window
         Dialog.Show()
         StartedProgram.Pump()
     End Sub
@@ -22,7 +22,7 @@ Public Class KeepCountTests
     Public Sub Dispose() Implements IDisposable.Dispose
         Dialog.Dispose()
         Window.Close()
-        ' The values MuiAsync.Shim writes under the machine key.
+        ' The values MuiAsync.Save writes under the machine key.
         Registry.LocalMachine.OpenSubKey(My.ChannelAsync.Lresult, True).DeleteValue(ControlAggregation.Cell, False)
         Template.KeepCountEnabled = False
         Template.KeepCount = -10

@@ -38,18 +38,18 @@ Public Class WindowTests
     <Fact>
     Public Sub TheStorageWindowOpensOnTheDriveAndFollowsADriveChange()
         Dim drive As String = StartedProgram.FixedDrives()(0)
-        Window.Transport(drive)
+        Window.OpenStorageWindow(drive)
         StartedProgram.Pump()
         Dim storage As My.StoreGridDeployment = Template.StorageWindow
         Assert.Equal(drive, storage.listDriveLetter.SelectedItem)
         Assert.True(storage.btnSetSize.Enabled)
-        Assert.Equal(New IO.DriveInfo(storage.listDriveLetter.Text & IO.Path.DirectorySeparatorChar).TotalSize, storage.GetOndblclick(drive))
-        Assert.Equal(0L, storage.GetOndblclick("no such drive"))
+        Assert.Equal(New IO.DriveInfo(storage.listDriveLetter.Text & IO.Path.DirectorySeparatorChar).TotalSize, storage.DriveSize(drive))
+        Assert.Equal(0L, storage.DriveSize("no such drive"))
         storage.DriveChanged(storage.listDriveLetter, EventArgs.Empty)
         StartedProgram.Pump()
         ' Each task closes its please-wait window.
         Assert.Empty(Application.OpenForms.OfType(Of ComparerControlStage)())
-        Window.Transport(drive)
+        Window.OpenStorageWindow(drive)
         Assert.Same(storage, Template.StorageWindow)
         storage.Close()
         Assert.Null(Template.StorageWindow)
@@ -75,16 +75,16 @@ Public Class WindowTests
         For index As Integer = 0 To drives.Length - 1
             Assert.Equal(drives(index), Window.IncreaseShadowStorageToolStripMenuItem.DropDownItems(index).Text)
             Window.ManageShadowStorageToolStripMenuItem.DropDownItems(index).PerformClick()
-            Assert.Equal(drives(index), Template.StorageWindow.Allowed)
+            Assert.Equal(drives(index), Template.StorageWindow.SelectedDrive)
         Next
     End Sub
 
     <Fact>
     Public Sub TheErrorReportShowsMessageTypeAndTraceAndItsHeaderBlinks()
         Dim report As New StringHandler()
-        report.Label = "the disk is gone"
-        report.Encrypted = "   at One()" & vbCrLf & "   at Two()"
-        report.Name = GetType(IO.IOException).ToString()
+        report.Message = "the disk is gone"
+        report.StackTrace = "   at One()" & vbCrLf & "   at Two()"
+        report.ExceptionType = GetType(IO.IOException).ToString()
         report.Show()
         Assert.Contains("the disk is gone", report.txtStackTrace.Text)
         Assert.Contains("System.IO.IOException", report.txtStackTrace.Text)

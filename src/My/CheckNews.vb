@@ -13,31 +13,31 @@ Public Class CheckNews
                 Dim used As Long = drive.TotalSize - drive.TotalFreeSpace
                 Dim space As EventAsync = Functions.ShadowStorage(Functions.VolumeOf(drive.Name.TrimEnd(IO.Path.DirectorySeparatorChar)))
                 Dim popup As New GroupPopup()
-                popup.Only = Me
-                popup.Ref = New Label() With {.AutoSize = True, .Location = New System.Drawing.Point(10, top), .Text = String.Format(UsageDrive.Marker, drive.Name, drive.VolumeLabel)}
-                popup.Failure = New Label() With {.AutoSize = True, .Location = New System.Drawing.Point(10, top + 18), .Text = String.Format(UsageTotal.Whole, Functions.FormatSize(drive.TotalSize))}
-                popup.Max = New Label() With {.AutoSize = True, .Location = New System.Drawing.Point(150, top + 18), .Text = String.Format(UsageFree.Vacant, Functions.FormatSize(drive.TotalFreeSpace))}
-                popup.Scheme = New Label() With {.AutoSize = True, .Location = New System.Drawing.Point(290, top + 18), .Text = String.Format(UsageTaken.Occupied, Functions.FormatSize(used))}
-                popup.Box = New Label() With {.AutoSize = True, .Location = New System.Drawing.Point(10, top + 36), .Text = String.Format(UsageShadow.Reserve, Functions.FormatSize(space.UsedSpace), Functions.FormatSize(space.MaxSpace))}
-                popup.Controllers = New LinkLabel() With {.AutoSize = True, .Location = New System.Drawing.Point(290, top + 36), .Text = UsageManage.Adjuster}
-                popup.Already = New Tom.SmoothProgressBar() With {.Location = New System.Drawing.Point(430, top), .Size = New System.Drawing.Size(150, 16), .Value = CInt(used * 100 \ drive.TotalSize)}
-                popup.Cert = New Tom.SmoothProgressBar() With {.Location = New System.Drawing.Point(430, top + 36), .Size = New System.Drawing.Size(150, 16)}
+                popup.Window = Me
+                popup.DriveLabel = New Label() With {.AutoSize = True, .Location = New System.Drawing.Point(10, top), .Text = String.Format(UsageDrive.Marker, drive.Name, drive.VolumeLabel)}
+                popup.TotalLabel = New Label() With {.AutoSize = True, .Location = New System.Drawing.Point(10, top + 18), .Text = String.Format(UsageTotal.Whole, Functions.FormatSize(drive.TotalSize))}
+                popup.FreeLabel = New Label() With {.AutoSize = True, .Location = New System.Drawing.Point(150, top + 18), .Text = String.Format(UsageFree.Vacant, Functions.FormatSize(drive.TotalFreeSpace))}
+                popup.UsedLabel = New Label() With {.AutoSize = True, .Location = New System.Drawing.Point(290, top + 18), .Text = String.Format(UsageTaken.Occupied, Functions.FormatSize(used))}
+                popup.ShadowLabel = New Label() With {.AutoSize = True, .Location = New System.Drawing.Point(10, top + 36), .Text = String.Format(UsageShadow.Reserve, Functions.FormatSize(space.UsedSpace), Functions.FormatSize(space.MaxSpace))}
+                popup.ManageLink = New LinkLabel() With {.AutoSize = True, .Location = New System.Drawing.Point(290, top + 36), .Text = UsageManage.Adjuster}
+                popup.DriveBar = New Tom.SmoothProgressBar() With {.Location = New System.Drawing.Point(430, top), .Size = New System.Drawing.Size(150, 16), .Value = CInt(used * 100 \ drive.TotalSize)}
+                popup.ShadowBar = New Tom.SmoothProgressBar() With {.Location = New System.Drawing.Point(430, top + 36), .Size = New System.Drawing.Size(150, 16)}
                 ' No shadow storage has no maximum, and its bar stays empty.
                 If space.MaxSpace <> 0 Then
-                    popup.Cert.Value = CInt(space.UsedSpace * 100 \ space.MaxSpace)
+                    popup.ShadowBar.Value = CInt(space.UsedSpace * 100 \ space.MaxSpace)
                 End If
                 Dim tool As New Tool(Nothing)
-                tool.Encoded = drive
-                tool.Progress = popup
-                tool.Remove()
-                tool.Argument()
-                tool.Bind()
-                tool.Update()
-                tool.GetFallback()
-                tool.GetChanging()
-                tool.Convert()
-                tool.Permission()
-                AddHandler popup.Controllers.LinkClicked, AddressOf tool.Copy
+                tool.Drive = drive
+                tool.Row = popup
+                tool.AddDriveLabel()
+                tool.AddTotalLabel()
+                tool.AddFreeLabel()
+                tool.AddUsedLabel()
+                tool.AddShadowLabel()
+                tool.AddManageLink()
+                tool.AddDriveBar()
+                tool.AddShadowBar()
+                AddHandler popup.ManageLink.LinkClicked, AddressOf tool.ManageClicked
                 row += 1
             End If
         Next

@@ -7,40 +7,40 @@ Imports System.Text
 
 Namespace My
 Public Class TopStack
-    Public Element As My.StoreGridDeployment
-    Public [Auto] As Restore_Point_Creator.SystemRestorePointCreator.Functions.ComparerControlStage
+    Public Window As My.StoreGridDeployment
+    Public Wait As Restore_Point_Creator.SystemRestorePointCreator.Functions.ComparerControlStage
 
     ''' <summary>
     ''' Turns the size box into a byte count, formats the drive if HasShadowStorage says it must, applies the
     ''' size, then refreshes the form.
     ''' </summary>
-    Sub [Get]()
-        Dim final As Long = 0
+    Sub SetSize()
+        Dim bytes As Long = 0
         ' Double.Parse throws on text that isn't a number; nothing here catches it.
-        Dim value As Double = Double.Parse(Element.txtSize.Text)
-        If Element.listSizeType.Text = BrushHandler.HighVersion Then
+        Dim size As Double = Double.Parse(Window.txtSize.Text)
+        If Window.listSizeType.Text = BrushHandler.HighVersion Then
             ' Each later unit multiplies by another 1024; e.g. 2 in the second unit gives 2 * 1024
             ' * 1024 = 2,097,152.
-            final = value * 1024
-        ElseIf Element.listSizeType.Text = Restore_Point_Creator.SystemRestorePointCreator.Functions.GridLayoutSafe.ValueChange Then
-            final = value * 1024 * 1024
-        ElseIf Element.listSizeType.Text = Trace.GreenKey Then
-            final = value * 1024 * 1024 * 1024
-        ElseIf Element.listSizeType.Text = Restore_Point_Creator.SystemRestorePointCreator.Functions.HolderCode.CellEncoded Then
-            final = value * 1024 * 1024 * 1024 * 1024
-        ElseIf Element.listSizeType.Text = EventGrid.Arg Then
+            bytes = size * 1024
+        ElseIf Window.listSizeType.Text = Restore_Point_Creator.SystemRestorePointCreator.Functions.GridLayoutSafe.ValueChange Then
+            bytes = size * 1024 * 1024
+        ElseIf Window.listSizeType.Text = Trace.GreenKey Then
+            bytes = size * 1024 * 1024 * 1024
+        ElseIf Window.listSizeType.Text = Restore_Point_Creator.SystemRestorePointCreator.Functions.HolderCode.CellEncoded Then
+            bytes = size * 1024 * 1024 * 1024 * 1024
+        ElseIf Window.listSizeType.Text = EventGrid.Arg Then
             ' Percentage of the drive's total: 25 on a 500,000,000,000-byte drive gives 0.25 *
             ' 500,000,000,000 = 125,000,000,000.
-            value /= 100
-            Dim total As Double = Element.GetOndblclick(Element.listDriveLetter.Text)
-            final = value * total
+            size /= 100
+            Dim total As Double = Window.DriveSize(Window.listDriveLetter.Text)
+            bytes = size * total
         End If
-        ' If no unit matched, final is still 0 and 0 is what gets applied below.
-        If Restore_Point_Creator.SystemRestorePointCreator.Functions.Functions.HasShadowStorage(Element.listDriveLetter.Text) = False Then
+        ' If no unit matched, bytes is still 0 and 0 is what gets applied below.
+        If Restore_Point_Creator.SystemRestorePointCreator.Functions.Functions.HasShadowStorage(Window.listDriveLetter.Text) = False Then
             'format drive
-            Dim dl = Element.listDriveLetter.Text
+            Dim drive = Window.listDriveLetter.Text
             If Environment.OSVersion.ToString.Contains(ItemSumView.Clsctx) Then
-                Dim proc = Diagnostics.Process.Start(ServerExceptionSys.Day, String.Format(FieldIgnoreSwitcher.Collate, dl))
+                Dim proc = Diagnostics.Process.Start(ServerExceptionSys.Day, String.Format(FieldIgnoreSwitcher.Collate, drive))
                 ' Waiting here keeps the size from being applied before formatting has finished;
                 ' the UI thread is blocked meanwhile.
                 proc.WaitForExit()
@@ -48,7 +48,7 @@ Public Class TopStack
                 Dim proc As New Process()
                 Dim procInfo As New ProcessStartInfo()
                 procInfo.FileName = ServerExceptionSys.Day
-                procInfo.Arguments = String.Format(FieldIgnoreSwitcher.Collate, dl)
+                procInfo.Arguments = String.Format(FieldIgnoreSwitcher.Collate, drive)
                 procInfo.Verb = Restore_Point_Creator.SystemRestorePointCreator.Functions.ConcatCategorySystem.Expando
                 procInfo.UseShellExecute = False
                 procInfo.CreateNoWindow = True
@@ -58,14 +58,14 @@ Public Class TopStack
             End If
         End If
         'apply
-        Restore_Point_Creator.SystemRestorePointCreator.Functions.Functions.SetShadowStorageSize(Element.listDriveLetter.Text, final)
+        Restore_Point_Creator.SystemRestorePointCreator.Functions.Functions.SetShadowStorageSize(Window.listDriveLetter.Text, bytes)
         'reload infos
-        Element.GetBbox()
-        [Auto].Format = True
-        [Auto].Close()
-        [Auto].Dispose()
-        [Auto] = Nothing
-        MsgBox([Error].CellLog, MsgBoxStyle.Information, Element.Text)
+        Window.ShowShadowStorage()
+        Wait.Finished = True
+        Wait.Close()
+        Wait.Dispose()
+        Wait = Nothing
+        MsgBox([Error].CellLog, MsgBoxStyle.Information, Window.Text)
     End Sub
 
 End Class
@@ -73,51 +73,51 @@ End Namespace
 
 Namespace My
 Public Class AceRegistryAttribute
-    Public Proxy As My.StoreGridDeployment
-    Public From As Restore_Point_Creator.SystemRestorePointCreator.Functions.ComparerControlStage
+    Public Window As My.StoreGridDeployment
+    Public Wait As Restore_Point_Creator.SystemRestorePointCreator.Functions.ComparerControlStage
 
-    Sub Dark()
+    Sub ShowDrive()
         'reload infos
-        Proxy.GetBbox()
-        Proxy.lblDriveSize.Text = String.Format(Sizing.Len, Restore_Point_Creator.SystemRestorePointCreator.Functions.Functions.FormatSize(Proxy.GetOndblclick(Proxy.listDriveLetter.Text)), Proxy.listDriveLetter.Text.Trim())
-        Proxy.btnSetSize.Text = String.Format(RadioSetupEvents.HandleCells, Proxy.listDriveLetter.Text)
-        Proxy.btnSetSize.Enabled = True
-        From.Format = True
-        From.Close()
-        From.Dispose()
-        From = Nothing
+        Window.ShowShadowStorage()
+        Window.lblDriveSize.Text = String.Format(Sizing.Len, Restore_Point_Creator.SystemRestorePointCreator.Functions.Functions.FormatSize(Window.DriveSize(Window.listDriveLetter.Text)), Window.listDriveLetter.Text.Trim())
+        Window.btnSetSize.Text = String.Format(RadioSetupEvents.HandleCells, Window.listDriveLetter.Text)
+        Window.btnSetSize.Enabled = True
+        Wait.Finished = True
+        Wait.Close()
+        Wait.Dispose()
+        Wait = Nothing
     End Sub
 End Class
 End Namespace
 
 Namespace My
 Public Class CommandString
-    Public [Stop] As Restore_Point_Creator.SystemRestorePointCreator.Functions.ComparerControlStage
-    Public Task As My.Access
+    Public Wait As Restore_Point_Creator.SystemRestorePointCreator.Functions.ComparerControlStage
+    Public Target As My.Access
 
     ''' <summary>
-    ''' Selects the list entry equal to Allowed and refreshes for it; if none matches, the labels
-    ''' stay as they were but [Stop] is still closed.
+    ''' Selects the list entry equal to SelectedDrive and refreshes for it; if none matches, the
+    ''' labels stay as they were but Wait is still closed.
     ''' </summary>
-    Sub Color()
-        For i As Integer = 0 To Task.Day.listDriveLetter.Items.Count - 1
-            If Task.Day.listDriveLetter.Items(i).ToString() = Task.Day.Allowed Then
+    Sub SelectDrive()
+        For i As Integer = 0 To Target.Window.listDriveLetter.Items.Count - 1
+            If Target.Window.listDriveLetter.Items(i).ToString() = Target.Window.SelectedDrive Then
                 'Select the drive letter
-                Task.Day.listDriveLetter.SelectedIndex = i
+                Target.Window.listDriveLetter.SelectedIndex = i
                 'reload infos
-                Task.Day.GetBbox()
+                Target.Window.ShowShadowStorage()
                 ' Shows the formatted total size of the selected drive along with its trimmed
                 ' letter.
-                Task.Day.lblDriveSize.Text = String.Format(Sizing.Len, Restore_Point_Creator.SystemRestorePointCreator.Functions.Functions.FormatSize(Task.Day.GetOndblclick(Task.Day.listDriveLetter.Text)), Task.Day.listDriveLetter.Text.Trim())
-                Task.Day.btnSetSize.Text = String.Format(RadioSetupEvents.HandleCells, Task.Day.listDriveLetter.Text)
-                Task.Day.btnSetSize.Enabled = True
+                Target.Window.lblDriveSize.Text = String.Format(Sizing.Len, Restore_Point_Creator.SystemRestorePointCreator.Functions.Functions.FormatSize(Target.Window.DriveSize(Target.Window.listDriveLetter.Text)), Target.Window.listDriveLetter.Text.Trim())
+                Target.Window.btnSetSize.Text = String.Format(RadioSetupEvents.HandleCells, Target.Window.listDriveLetter.Text)
+                Target.Window.btnSetSize.Enabled = True
                 Exit For
             End If
         Next
-        [Stop].Format = True
-        [Stop].Close()
-        [Stop].Dispose()
-        [Stop] = Nothing
+        Wait.Finished = True
+        Wait.Close()
+        Wait.Dispose()
+        Wait = Nothing
     End Sub
 
 End Class
@@ -125,35 +125,34 @@ End Namespace
 
 Namespace Restore_Point_Creator.SystemRestorePointCreator.Functions
 Public Class DeleteEnumMenu
-    Public Left As String
-    Public Code As MibControlHandler
+    Public DriveLetter As String
+    Public MainWindow As MibControlHandler
 
     ''' <summary>
-    ''' With Nothing, Left and Code stay Nothing and Real will fail on its first use of them.
+    ''' With Nothing, DriveLetter and MainWindow stay Nothing and IncreaseStorage will fail on its
+    ''' first use of them.
     ''' </summary>
-    Public Sub New(ByVal order As DeleteEnumMenu)
-        If order IsNot Nothing Then
-            Left = order.Left
-            Code = order.Code
+    Public Sub New(ByVal other As DeleteEnumMenu)
+        If other IsNot Nothing Then
+            DriveLetter = other.DriveLetter
+            MainWindow = other.MainWindow
         End If
     End Sub
 
-    Public Sub Instantiation(ByVal value As Object, ByVal length As EventArgs)
-        Real()
+    Public Sub Increase(ByVal sender As Object, ByVal e As EventArgs)
+        IncreaseStorage()
     End Sub
 
     ''' <summary>
     ''' Raises the drive's allowance by the largest of 20, 15, 10 or 5 GiB that still leaves it
     ''' strictly below the drive's total size.
     ''' </summary>
-    Sub Real()
-        Dim owner As MibControlHandler = Code
-        Dim driveLetter As String = Left
+    Sub IncreaseStorage()
         Try
-            Dim space As EventAsync = Functions.ShadowStorage(Functions.VolumeOf(driveLetter))
+            Dim space As EventAsync = Functions.ShadowStorage(Functions.VolumeOf(DriveLetter))
             Dim totalSize As Long = 0
             For Each drive As DriveInfo In My.Computer.FileSystem.Drives
-                If drive.RootDirectory.ToString().Replace(InfoDialog.EventMulticodepage, My.Property.Owner) = driveLetter Then
+                If drive.RootDirectory.ToString().Replace(InfoDialog.EventMulticodepage, My.Property.Owner) = DriveLetter Then
                     totalSize = drive.TotalSize
                     Exit For
                 End If
@@ -176,30 +175,30 @@ Public Class DeleteEnumMenu
                 newSize = currentSize + 5368709120L
                 note = ChangeSecureField.KeyInvalid
             Else
-                MsgBox(My.ScopeData.ReadHeight, MsgBoxStyle.Information, owner.Text)
-                owner.Transport(driveLetter)
+                MsgBox(My.ScopeData.ReadHeight, MsgBoxStyle.Information, MainWindow.Text)
+                MainWindow.OpenStorageWindow(DriveLetter)
                 Exit Sub
             End If
-            Functions.SetShadowStorageSize(driveLetter, newSize)
+            Functions.SetShadowStorageSize(DriveLetter, newSize)
             Dim message As New StringBuilder()
             message.AppendLine(EditorCode.StyleAscii)
             message.AppendLine()
             message.AppendLine(UnmanagedZip.Headers & Functions.FormatSize(currentSize))
             message.AppendLine(SetMetadata.CurrentHandle & Functions.FormatSize(newSize))
             message.AppendLine(note)
-            MsgBox(message.ToString().Trim(), MsgBoxStyle.Information, owner.Text)
+            MsgBox(message.ToString().Trim(), MsgBoxStyle.Information, MainWindow.Text)
         Catch ex As Exception
-            MsgBox(My.ScopeData.ReadHeight, MsgBoxStyle.Information, owner.Text)
-            owner.Transport(driveLetter)
+            MsgBox(My.ScopeData.ReadHeight, MsgBoxStyle.Information, MainWindow.Text)
+            MainWindow.OpenStorageWindow(DriveLetter)
         End Try
     End Sub
 
-    Public Sub [Get](ByVal obj As Object, ByVal help As EventArgs)
-        GetExpressions()
+    Public Sub Manage(ByVal sender As Object, ByVal e As EventArgs)
+        ShowStorageWindow()
     End Sub
 
-    Sub GetExpressions()
-        Code.Transport(Left)
+    Sub ShowStorageWindow()
+        MainWindow.OpenStorageWindow(DriveLetter)
     End Sub
 
 End Class
@@ -207,71 +206,71 @@ End Namespace
 
 Namespace My
 Public Class Access
-    Public Day As My.StoreGridDeployment
+    Public Window As My.StoreGridDeployment
 End Class
 End Namespace
 
 Namespace Restore_Point_Creator.SystemRestorePointCreator.Functions
 Public Class Tool
-    Public Encoded As DriveInfo
-    Public Progress As My.GroupPopup
+    Public Drive As DriveInfo
+    Public Row As My.GroupPopup
 
-    Public Sub New(ByVal result As Tool)
-        If result IsNot Nothing Then
-            Encoded = result.Encoded
+    Public Sub New(ByVal other As Tool)
+        If other IsNot Nothing Then
+            Drive = other.Drive
         End If
     End Sub
 
-    Sub Update()
-        Progress.Only.GroupBox1.Controls.Add(Progress.Scheme)
+    Sub AddUsedLabel()
+        Row.Window.GroupBox1.Controls.Add(Row.UsedLabel)
     End Sub
 
-    Sub Convert()
-        Progress.Only.GroupBox1.Controls.Add(Progress.Already)
+    Sub AddDriveBar()
+        Row.Window.GroupBox1.Controls.Add(Row.DriveBar)
     End Sub
 
-    Sub Permission()
-        Progress.Only.GroupBox1.Controls.Add(Progress.Cert)
+    Sub AddShadowBar()
+        Row.Window.GroupBox1.Controls.Add(Row.ShadowBar)
     End Sub
 
-    Sub Remove()
-        Progress.Only.GroupBox1.Controls.Add(Progress.Ref)
+    Sub AddDriveLabel()
+        Row.Window.GroupBox1.Controls.Add(Row.DriveLabel)
     End Sub
 
-    Sub Argument()
-        Progress.Only.GroupBox1.Controls.Add(Progress.Failure)
+    Sub AddTotalLabel()
+        Row.Window.GroupBox1.Controls.Add(Row.TotalLabel)
     End Sub
 
-    Sub Bind()
-        Progress.Only.GroupBox1.Controls.Add(Progress.Max)
+    Sub AddFreeLabel()
+        Row.Window.GroupBox1.Controls.Add(Row.FreeLabel)
     End Sub
 
-    Public Sub Copy(ByVal evt As Object, ByVal hash As EventArgs)
-        [Get]()
+    Public Sub ManageClicked(ByVal sender As Object, ByVal e As EventArgs)
+        OpenStorageWindow()
     End Sub
 
-    Sub [Get]()
-        Dim owner As My.CheckNews = Progress.Only
-        Dim driveLetter As String = Encoded.RootDirectory.ToString().Replace(InfoDialog.EventMulticodepage, My.Property.Owner)
+    Sub OpenStorageWindow()
+        Dim owner As My.CheckNews = Row.Window
+        Dim driveLetter As String = Drive.RootDirectory.ToString().Replace(InfoDialog.EventMulticodepage, My.Property.Owner)
         ' Only one StoreGridDeployment window at a time: a new one takes the drive through
-        ' Allowed, while an open one is handed it through Callback and brought forward.
+        ' SelectedDrive, while an open one is handed it through SelectDrive and brought forward.
         If Template.StorageWindow Is Nothing Then
             Template.StorageWindow = New My.StoreGridDeployment()
             Template.StorageWindow.Icon = owner.Icon
-            Template.StorageWindow.Allowed = driveLetter
+            Template.StorageWindow.SelectedDrive = driveLetter
             Template.StorageWindow.Show()
         Else
-            Template.StorageWindow.Callback(driveLetter)
+            Template.StorageWindow.SelectDrive(driveLetter)
             Template.StorageWindow.BringToFront()
         End If
     End Sub
 
-    Sub GetChanging()
-        Progress.Only.GroupBox1.Controls.Add(Progress.Controllers)
+    Sub AddManageLink()
+        Row.Window.GroupBox1.Controls.Add(Row.ManageLink)
     End Sub
 
-    Sub GetFallback()
-        Progress.Only.GroupBox1.Controls.Add(Progress.Box)
+    Sub AddShadowLabel()
+        Row.Window.GroupBox1.Controls.Add(Row.ShadowLabel)
     End Sub
 
 End Class
@@ -290,16 +289,16 @@ End Namespace
 
 Namespace My
 Public Class GroupPopup
-    Public Only As My.CheckNews
+    Public Window As My.CheckNews
 
-    Public Ref As Label
-    Public Failure As Label
-    Public Max As Label
-    Public Box As Label
-    Public Scheme As Label
-    Public Controllers As LinkLabel
-    Public Already As Tom.SmoothProgressBar
-    Public Cert As Tom.SmoothProgressBar
+    Public DriveLabel As Label
+    Public TotalLabel As Label
+    Public FreeLabel As Label
+    Public ShadowLabel As Label
+    Public UsedLabel As Label
+    Public ManageLink As LinkLabel
+    Public DriveBar As Tom.SmoothProgressBar
+    Public ShadowBar As Tom.SmoothProgressBar
 
 End Class
 End Namespace

@@ -4,7 +4,7 @@ Namespace My
 ''' </summary>
 Public Class StoreGridDeployment
 
-    Public Allowed As String
+    Public SelectedDrive As String
 
     Sub Loaded(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         For Each drive As IO.DriveInfo In My.Computer.FileSystem.Drives
@@ -12,39 +12,39 @@ Public Class StoreGridDeployment
                 listDriveLetter.Items.Add(drive.Name.TrimEnd(IO.Path.DirectorySeparatorChar))
             End If
         Next
-        Callback(Allowed)
+        SelectDrive(SelectedDrive)
     End Sub
 
     ''' <summary>
     ''' Selects the drive and shows its figures.
     ''' </summary>
-    Public Sub Callback(ByVal drive As String)
-        Allowed = drive
+    Public Sub SelectDrive(ByVal drive As String)
+        SelectedDrive = drive
         Dim task As New CommandString()
-        task.Stop = New ComparerControlStage()
-        task.Task = New Access()
-        task.Task.Day = Me
-        Behind(task.Stop, AddressOf task.Color)
+        task.Wait = New ComparerControlStage()
+        task.Target = New Access()
+        task.Target.Window = Me
+        RunWaiting(task.Wait, AddressOf task.SelectDrive)
     End Sub
 
     Sub DriveChanged(ByVal sender As Object, ByVal e As EventArgs) Handles listDriveLetter.SelectionChangeCommitted
         Dim task As New AceRegistryAttribute()
-        task.Proxy = Me
-        task.From = New ComparerControlStage()
-        Behind(task.From, AddressOf task.Dark)
+        task.Window = Me
+        task.Wait = New ComparerControlStage()
+        RunWaiting(task.Wait, AddressOf task.ShowDrive)
     End Sub
 
     Sub SetSize(ByVal sender As Object, ByVal e As EventArgs) Handles btnSetSize.Click
         Dim task As New TopStack()
-        task.Element = Me
-        task.Auto = New ComparerControlStage()
-        Behind(task.Auto, AddressOf task.Get)
+        task.Window = Me
+        task.Wait = New ComparerControlStage()
+        RunWaiting(task.Wait, AddressOf task.SetSize)
     End Sub
 
     ''' <summary>
     ''' Runs the task on the UI thread while its please-wait window is up; the task closes it.
     ''' </summary>
-    Sub Behind(ByVal wait As ComparerControlStage, ByVal task As MethodInvoker)
+    Sub RunWaiting(ByVal wait As ComparerControlStage, ByVal task As MethodInvoker)
         wait.Show(Me)
         wait.Update()
         task()
@@ -53,7 +53,7 @@ Public Class StoreGridDeployment
     ''' <summary>
     ''' The drive's total size in bytes, or 0 when no ready drive has that letter.
     ''' </summary>
-    Public Function GetOndblclick(ByVal drive As String) As Long
+    Public Function DriveSize(ByVal drive As String) As Long
         For Each info As IO.DriveInfo In My.Computer.FileSystem.Drives
             If info.IsReady AndAlso info.Name.TrimEnd(IO.Path.DirectorySeparatorChar) = drive Then
                 Return info.TotalSize
@@ -65,7 +65,7 @@ Public Class StoreGridDeployment
     ''' <summary>
     ''' Shows the selected drive's shadow storage: used, allocated and maximum size.
     ''' </summary>
-    Public Sub GetBbox()
+    Public Sub ShowShadowStorage()
         Dim space As EventAsync = Functions.ShadowStorage(Functions.VolumeOf(listDriveLetter.Text))
         lblShadowStorage.Text = String.Format(StorageFigures.Spread, Functions.FormatSize(space.UsedSpace), Functions.FormatSize(space.AllocatedSpace), Functions.FormatSize(space.MaxSpace))
     End Sub

@@ -1,15 +1,15 @@
 Namespace My
 Public Class ViewCollection
-    Public Data As MibControlHandler
+    Public MainWindow As MibControlHandler
     Public Sub New()
         InitializeComponent()
     End Sub
-    Public Sub GetCallback(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Public Sub Loaded(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' If the key is absent, OpenSubKey returns Nothing and this line throws. A missing value
         ' leaves the text box empty.
         txtMaxNumber.Text = CStr(Microsoft.Win32.Registry.LocalMachine.OpenSubKey(CryptMutablesFlags.Managed, False).GetValue(ObjectSetReader.MsocbvcrEvent, Nothing))
     End Sub
-    Public Sub Channel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
+    Public Sub Save(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         ' IsNumeric also accepts decimals and large numbers. Short.Parse below needs a whole
         ' number from -32768 to 32767.
         If IsNumeric(txtMaxNumber.Text.Trim()) Then
@@ -21,18 +21,18 @@ Public Class ViewCollection
             With Me
                 ' Setting KeepCount here makes the next Try keep this many points.
                 LongEvent.KeepCount = Short.Parse(.txtMaxNumber.Text.Trim())
-                .Data.KeepXAmountOfRestorePointsToolStripMenuItem.Text = PerfAttributeXml.Keyid & txtMaxNumber.Text.Trim() & AttributeCallback.Setup
+                .MainWindow.KeepXAmountOfRestorePointsToolStripMenuItem.Text = PerfAttributeXml.Keyid & txtMaxNumber.Text.Trim() & AttributeCallback.Setup
                 .Close()
             End With
         End If
     End Sub
-    Public Sub Registry(ByVal sender As Object, ByVal e As KeyEventArgs) Handles txtMaxNumber.KeyUp
+    Public Sub MaxNumberKeyUp(ByVal sender As Object, ByVal e As KeyEventArgs) Handles txtMaxNumber.KeyUp
         If e.KeyCode = Keys.Enter Then btnOK.PerformClick()
     End Sub
-    Public Sub Change(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+    Public Sub Cancel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         With Me
             ' Cancel unticks the menu item and leaves the stored count unchanged.
-            .Data.KeepXAmountOfRestorePointsToolStripMenuItem.Checked = False
+            .MainWindow.KeepXAmountOfRestorePointsToolStripMenuItem.Checked = False
             .Close()
         End With
     End Sub

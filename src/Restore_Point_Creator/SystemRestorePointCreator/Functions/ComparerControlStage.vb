@@ -1,13 +1,13 @@
 Namespace Restore_Point_Creator.SystemRestorePointCreator.Functions
 ''' <summary>
-''' The please-wait window. Its task closes it once it has set Format.
+''' The please-wait window. Its task closes it once it has set Finished.
 ''' </summary>
 Public Class ComparerControlStage
 
-    Public Format As Boolean
+    Public Finished As Boolean
 
     Sub Hold(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
-        If Not Format Then
+        If Not Finished Then
             e.Cancel = True
         End If
     End Sub

@@ -16,7 +16,7 @@ Namespace Restore_Point_Creator.SystemRestorePointCreator.Functions
         ''' </summary>
         Sub Begin(ByVal sender As Object, ByVal e As ApplicationServices.StartupEventArgs) Handles Me.Startup
             AddHandler AppDomain.CurrentDomain.AssemblyResolve, AddressOf ResolveAssembly
-            ' The values MuiAsync.Shim writes; the count is used only when it parses as a Short.
+            ' The values MuiAsync.Save writes; the count is used only when it parses as a Short.
             Dim settings As RegistryKey = Registry.LocalMachine.OpenSubKey(My.ChannelAsync.Lresult, False)
             Dim count As Short
             If CStr(settings.GetValue(ControlAggregation.Cell, Nothing)) = IdentityInfo.Calg AndAlso Short.TryParse(CStr(settings.GetValue(My.SchemesDeflate.Msocbvcr, Nothing)), count) Then
@@ -56,7 +56,7 @@ Namespace Restore_Point_Creator.SystemRestorePointCreator.Functions
                     Threading.Thread.Sleep(500)
                 End While
                 WaitWindow.Invoke(New MethodInvoker(Sub()
-                                                    WaitWindow.Format = True
+                                                    WaitWindow.Finished = True
                                                     WaitWindow.Close()
                                                 End Sub))
             End If

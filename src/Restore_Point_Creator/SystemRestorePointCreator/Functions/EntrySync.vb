@@ -40,7 +40,7 @@ Namespace Restore_Point_Creator.SystemRestorePointCreator.Functions
 
         Public Sub ShowErrorReport(ByVal sender As Object, ByVal e As ApplicationServices.UnhandledExceptionEventArgs) Handles Me.UnhandledException
             ' The report shows the exception's message, its stack trace and its type.
-            GridBrushSoap.Executable(e.Exception.Message, e.Exception.StackTrace, e.Exception.GetType())
+            GridBrushSoap.Show(e.Exception.Message, e.Exception.StackTrace, e.Exception.GetType())
         End Sub
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _

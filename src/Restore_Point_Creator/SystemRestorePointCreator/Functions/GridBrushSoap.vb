@@ -6,16 +6,15 @@ Public Module GridBrushSoap
     ''' Shows the error dialog modally, then kills the process, so this method never returns
     ''' normally.
     ''' </summary>
-    Sub Executable(ByVal fore As String, ByVal move As String, ByVal [public] As Type)
+    Sub Show(ByVal message As String, ByVal stackTrace As String, ByVal exceptionType As Type)
         Dim errorDialog As New StringHandler()
 
         With errorDialog
             .Text = My.Surrogate.SystemScopes
             .lblHeader.Text = My.Surrogate.SystemScopes
-            Dim errorString As String = move
-            .Encrypted = errorString
-            .Label = fore
-            .Name = [public].ToString()
+            .StackTrace = stackTrace
+            .Message = message
+            .ExceptionType = exceptionType.ToString()
             .ShowDialog()
         End With
         Process.GetCurrentProcess().Kill()

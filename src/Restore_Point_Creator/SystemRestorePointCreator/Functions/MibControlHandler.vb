@@ -13,10 +13,10 @@ Public Class MibControlHandler
         For Each drive As IO.DriveInfo In My.Computer.FileSystem.Drives
             If drive.DriveType = IO.DriveType.Fixed Then
                 Dim entry As New DeleteEnumMenu(Nothing)
-                entry.Left = drive.Name.TrimEnd(IO.Path.DirectorySeparatorChar)
-                entry.Code = Me
-                IncreaseShadowStorageToolStripMenuItem.DropDownItems.Add(entry.Left, Nothing, AddressOf entry.Instantiation)
-                ManageShadowStorageToolStripMenuItem.DropDownItems.Add(entry.Left, Nothing, AddressOf entry.Get)
+                entry.DriveLetter = drive.Name.TrimEnd(IO.Path.DirectorySeparatorChar)
+                entry.MainWindow = Me
+                IncreaseShadowStorageToolStripMenuItem.DropDownItems.Add(entry.DriveLetter, Nothing, AddressOf entry.Increase)
+                ManageShadowStorageToolStripMenuItem.DropDownItems.Add(entry.DriveLetter, Nothing, AddressOf entry.Manage)
             End If
         Next
     End Sub
@@ -24,7 +24,7 @@ Public Class MibControlHandler
     Sub KeepCount(ByVal sender As Object, ByVal e As EventArgs) Handles KeepXAmountOfRestorePointsToolStripMenuItem.Click
         If KeepXAmountOfRestorePointsToolStripMenuItem.Checked Then
             Dim dialog As New MuiAsync()
-            dialog.Crypt = Me
+            dialog.MainWindow = Me
             dialog.Icon = Me.Icon
             dialog.ShowDialog(Me)
         Else
@@ -52,16 +52,16 @@ Public Class MibControlHandler
     End Sub
 
     ''' <summary>
-    ''' Opens the StoreGridDeployment window for the drive, as Tool.Get does.
+    ''' Opens the StoreGridDeployment window for the drive, as Tool.OpenStorageWindow does.
     ''' </summary>
-    Public Sub Transport(ByVal drive As String)
+    Public Sub OpenStorageWindow(ByVal drive As String)
         If Template.StorageWindow Is Nothing Then
             Template.StorageWindow = New My.StoreGridDeployment()
             Template.StorageWindow.Icon = Me.Icon
-            Template.StorageWindow.Allowed = drive
+            Template.StorageWindow.SelectedDrive = drive
             Template.StorageWindow.Show()
         Else
-            Template.StorageWindow.Callback(drive)
+            Template.StorageWindow.SelectDrive(drive)
             Template.StorageWindow.BringToFront()
         End If
     End Sub
