@@ -20,10 +20,10 @@ Namespace Restore_Point_Creator.SystemRestorePointCreator.Functions
             Dim requested As Reflection.AssemblyName = New Reflection.AssemblyName(args.Name)
             Dim data As Byte()
             If requested.Name = ThumbString.Shadow Then
-                data = CType(My.DataMetadata.Get().GetObject(ThumbString.Shadow, My.DataMetadata.Changed), Byte())
+                data = CType(My.DataMetadata.ResourceManager().GetObject(ThumbString.Shadow, My.DataMetadata.Culture), Byte())
                 Return Reflection.Assembly.Load(data)
             ElseIf requested.Name = ResultEventTab.Callback Then
-                data = CType(My.DataMetadata.Get().GetObject(BoxQueryGet.Perf, My.DataMetadata.Changed), Byte())
+                data = CType(My.DataMetadata.ResourceManager().GetObject(BoxQueryGet.Perf, My.DataMetadata.Culture), Byte())
                 Return Reflection.Assembly.Load(data)
             End If
             Return Nothing

@@ -31,7 +31,7 @@ Partial Class MuiAsync
         '
         'btnCancel
         '
-        Me.btnCancel.Image = CType(My.DataMetadata.Get().GetObject(OperationGeneratedEvent.SizeLength, My.DataMetadata.Changed), System.Drawing.Bitmap)
+        Me.btnCancel.Image = CType(My.DataMetadata.ResourceManager().GetObject(OperationGeneratedEvent.SizeLength, My.DataMetadata.Culture), System.Drawing.Bitmap)
         Me.btnCancel.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btnCancel.Location = New System.Drawing.Point(265, 39)
         Me.btnCancel.Name = RecipientHandler.Init
@@ -42,7 +42,7 @@ Partial Class MuiAsync
         '
         'btnOK
         '
-        Me.btnOK.Image = CType(My.DataMetadata.Get().GetObject(My.StorageGenerator.Context, My.DataMetadata.Changed), System.Drawing.Bitmap)
+        Me.btnOK.Image = CType(My.DataMetadata.ResourceManager().GetObject(My.StorageGenerator.Context, My.DataMetadata.Culture), System.Drawing.Bitmap)
         Me.btnOK.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btnOK.Location = New System.Drawing.Point(265, 10)
         Me.btnOK.Name = My.CompilerImplicitly.Center

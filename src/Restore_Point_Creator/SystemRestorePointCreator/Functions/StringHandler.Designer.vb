@@ -75,7 +75,7 @@ Partial Class StringHandler
         '
         'PictureBox1
         '
-        Me.PictureBox1.Image = CType(My.DataMetadata.Get().GetObject(My.InfoEventConverter.RedirectType, My.DataMetadata.Changed), System.Drawing.Bitmap)
+        Me.PictureBox1.Image = CType(My.DataMetadata.ResourceManager().GetObject(My.InfoEventConverter.RedirectType, My.DataMetadata.Culture), System.Drawing.Bitmap)
         Me.PictureBox1.Location = New System.Drawing.Point(12, 5)
         Me.PictureBox1.Name = My.Printdlg.Record
         Me.PictureBox1.Size = New System.Drawing.Size(33, 31)

@@ -31,7 +31,7 @@ Public Class StringHandler
         End With
 
         txtStackTrace.Text = report.ToString().Trim
-        Dim pictureBitmap As Bitmap = New Bitmap(CType(My.DataMetadata.Get().GetObject(OperationGeneratedEvent.SizeLength, My.DataMetadata.Changed), Bitmap))
+        Dim pictureBitmap As Bitmap = New Bitmap(CType(My.DataMetadata.ResourceManager().GetObject(OperationGeneratedEvent.SizeLength, My.DataMetadata.Culture), Bitmap))
         Dim ico As Icon = System.Drawing.Icon.FromHandle(pictureBitmap.GetHicon())
         Me.Icon = ico
         pictureBitmap.Dispose()
