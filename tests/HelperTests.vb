@@ -1,7 +1,7 @@
 Imports Microsoft.Win32
 
 ''' <summary>
-''' The rules of the helpers the jobs rest on.
+''' The rules of the helpers that the program rests on.
 ''' </summary>
 Public Class HelperTests
 

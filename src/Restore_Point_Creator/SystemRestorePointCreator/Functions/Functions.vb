@@ -252,37 +252,35 @@ Namespace Restore_Point_Creator.SystemRestorePointCreator.Functions
 #End Region
 
 		Public Sub Results()
-			Dim Provision As String = Regex.Match(CStr(Registry.ClassesRoot.OpenSubKey(My.MessageView.Dialog).GetValue(My.Property.Owner)), Http.NetName, RegexOptions.IgnoreCase).Groups(1).Value.Replace(My.DataApplicationCert.Range, My.Property.Owner).Trim
+			Dim program As String = Regex.Match(CStr(Registry.ClassesRoot.OpenSubKey(My.MessageView.Dialog).GetValue(My.Property.Owner)), Http.NetName, RegexOptions.IgnoreCase).Groups(1).Value.Replace(My.DataApplicationCert.Range, My.Property.Owner).Trim
 			MsgBox(ViewNameArgs.Mouse, MsgBoxStyle.Critical, AttributeInfo.Sweep)
-			Process.Start(Provision, My.ObjectProperty.Uri)
+			Process.Start(program, My.ObjectProperty.Uri)
 		End Sub
 
-		Public Function Before(ByVal plugins As String) As String
-			Dim carte As ManagementObject
-			plugins = plugins.ToUpper
-			Dim str As String = VolumeOf(plugins)
-			Dim value As ManagementObjectSearcher = New ManagementObjectSearcher(AssemblyParse.NameGrid, NameCollectionBrush.Close)
-			Dim str2 As String
-			For Each carte In value.[Get]
+		Public Function Before(ByVal drive As String) As String
+			Dim entry As ManagementObject
+			drive = drive.ToUpper
+			Dim volume As String = VolumeOf(drive)
+			Dim searcher As ManagementObjectSearcher = New ManagementObjectSearcher(AssemblyParse.NameGrid, NameCollectionBrush.Close)
+			Dim result As String
+			For Each entry In searcher.[Get]
 				' The argument was uppercased above, so this is an exact match against the
 				' uppercased text.
-				If carte(Scope.Section).ToString = plugins Then
+				If entry(Scope.Section).ToString = drive Then
 					' Nothing is returned both when no entry matches and when the matching entry
 					' has no value.
-					If carte(My.LogLine.Strip) = Nothing Then
-						value.Dispose()
-						carte.Dispose()
+					If entry(My.LogLine.Strip) = Nothing Then
+						searcher.Dispose()
+						entry.Dispose()
 						Return Nothing
 					End If
-					str2 = CStr(carte(My.LogLine.Strip))
-					str = str2
-					value.Dispose()
-					carte.Dispose()
-					value = Nothing
-					Return str2
+					result = CStr(entry(My.LogLine.Strip))
+					searcher.Dispose()
+					entry.Dispose()
+					Return result
 				End If
 			Next
-			value.Dispose()
+			searcher.Dispose()
 			Return Nothing
 		End Function
 

@@ -66,61 +66,53 @@ Namespace My
 
 	#Region "List View Sort"
 	''' <summary>
-	''' ListView sorter. Error holds the column index and Unique holds the sort direction.
+	''' ListView sorter. Column holds the column index and Order holds the sort direction.
 	''' </summary>
 	Public Class StripInternal
 		Implements IComparer
 
-		Public [Error] As Integer
-		Public Unique As SortOrder
+		Public Column As Integer
+		Public Order As SortOrder
 
-		Public Sub New(ByVal file As Integer, ByVal index As SortOrder)
-			Me.Error = file
-			Unique = index
+		Public Sub New(ByVal column As Integer, ByVal order As SortOrder)
+			Me.Column = column
+			Me.Order = order
 		End Sub
 
-		Public Function Compare(ByVal source As Object, ByVal child As Object) As Integer Implements IComparer.Compare
-			Dim item As ListViewItem = CType(source, ListViewItem)
-			Dim list As ListViewItem = CType(child, ListViewItem)
-			Dim s As String
+		Public Function Compare(ByVal x As Object, ByVal y As Object) As Integer Implements IComparer.Compare
+			Dim xItem As ListViewItem = CType(x, ListViewItem)
+			Dim yItem As ListViewItem = CType(y, ListViewItem)
+			Dim xText As String
 			' Rows lacking the column compare as Property.Owner, so they sort together.
-			If item.SubItems.Count > Me.Error Then
-				s = item.SubItems.Item(Me.Error).Text
+			If xItem.SubItems.Count > Me.Column Then
+				xText = xItem.SubItems.Item(Me.Column).Text
 			Else
-				s = [Property].Owner
+				xText = [Property].Owner
 			End If
-			Dim str3 As String
-			If list.SubItems.Count > Me.Error Then
-				str3 = list.SubItems.Item(Me.Error).Text
+			Dim yText As String
+			If yItem.SubItems.Count > Me.Column Then
+				yText = yItem.SubItems.Item(Me.Column).Text
 			Else
-				str3 = [Property].Owner
+				yText = [Property].Owner
 			End If
-			If (Me.Unique = SortOrder.Ascending) Then
+			If (Me.Order = SortOrder.Ascending) Then
 				' Numbers are tried before dates, so "9" sorts before "10". Pairs of mixed kinds
 				' fall back to text comparison.
-				If (IsNumeric(s) And IsNumeric(str3)) Then
-					Dim num As Double = CDbl(s)
-					Dim num2 As Double = CDbl(str3)
-					Return num.CompareTo(num2)
-				ElseIf (IsDate(s) And IsDate(str3)) Then
-					Dim time As Date = Date.Parse(s)
-					Dim time2 As Date = Date.Parse(str3)
-					Return time.CompareTo(time2)
+				If (IsNumeric(xText) And IsNumeric(yText)) Then
+					Return CDbl(xText).CompareTo(CDbl(yText))
+				ElseIf (IsDate(xText) And IsDate(yText)) Then
+					Return Date.Parse(xText).CompareTo(Date.Parse(yText))
 				End If
-				Return String.Compare(s, str3)
+				Return String.Compare(xText, yText)
 			End If
 			' Any order other than Ascending, including None, sorts descending by swapping the
 			' operands.
-			If (IsNumeric(s) And IsNumeric(str3)) Then
-				Dim num3 As Double = CDbl(str3)
-				Dim num4 As Double = CDbl(s)
-				Return num3.CompareTo(num4)
-			ElseIf (IsDate(s) And IsDate(str3)) Then
-				Dim time3 As Date = Date.Parse(str3)
-				Dim time4 As Date = Date.Parse(s)
-				Return time3.CompareTo(time4)
+			If (IsNumeric(xText) And IsNumeric(yText)) Then
+				Return CDbl(yText).CompareTo(CDbl(xText))
+			ElseIf (IsDate(xText) And IsDate(yText)) Then
+				Return Date.Parse(yText).CompareTo(Date.Parse(xText))
 			End If
-			Return String.Compare(str3, s)
+			Return String.Compare(yText, xText)
 		End Function
 
 	End Class
