@@ -9,7 +9,7 @@ Namespace My
         ''' the same file however the program was started.
         ''' </summary>
         Public Dtm As String = Path.Combine(New FileInfo(Diagnostics.Process.GetCurrentProcess().MainModule.FileName).DirectoryName, CallEventSafe.Panel)
-        Public Noseek As ArgsSearch
+        Public WaitWindow As ArgsSearch
 
         Public Sub New()
             MyBase.New(Global.Microsoft.VisualBasic.ApplicationServices.AuthenticationMode.Windows)
@@ -24,11 +24,11 @@ Namespace My
         End Sub
 
         ''' <summary>
-        ''' Max matches on the simple assembly name only, so a request for any version or culture of
-        ''' these two libraries gets the bundled bytes. Any other name returns Nothing and
-        ''' resolution carries on as if this handler were absent.
+        ''' ResolveAssembly matches on the simple assembly name only, so a request for any version or
+        ''' culture of these two libraries gets the bundled bytes. Any other name returns Nothing
+        ''' and resolution carries on as if this handler were absent.
         ''' </summary>
-        Public Function Max(ByVal sender As Object, ByVal args As System.ResolveEventArgs) As System.Reflection.Assembly
+        Public Function ResolveAssembly(ByVal sender As Object, ByVal args As System.ResolveEventArgs) As System.Reflection.Assembly
             Select Case (New System.Reflection.AssemblyName(args.Name)).Name
                 Case "SmoothProgressBar"
                     Dim bits As Byte() = DataMetadata.SmoothProgressBar
@@ -41,7 +41,7 @@ Namespace My
             End Select
         End Function
 
-        Public Sub [Type]()
+        Public Sub WriteTimestamp()
             ' The StreamWriter path constructor overwrites the file, so it only ever holds the
             ' latest local time.
             Dim write As New StreamWriter(AsyncProperty.Process)
@@ -50,7 +50,7 @@ Namespace My
             write.Dispose()
         End Sub
 
-        Public Sub Method(ByVal sender As Object, ByVal e As Global.Microsoft.VisualBasic.ApplicationServices.UnhandledExceptionEventArgs) Handles Me.UnhandledException
+        Public Sub ShowErrorReport(ByVal sender As Object, ByVal e As Global.Microsoft.VisualBasic.ApplicationServices.UnhandledExceptionEventArgs) Handles Me.UnhandledException
             Collection.Internal(e.Exception.Message, e.Exception.Message, e.Exception.GetType())
         End Sub
 

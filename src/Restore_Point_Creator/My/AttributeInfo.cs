@@ -17,9 +17,9 @@ namespace Restore_Point_Creator.My
     {
         public string Dtm;
 
-        public ItemImplPrinter Noseek;
+        public ItemImplPrinter WaitWindow;
 
-        public Assembly Max(object value, ResolveEventArgs context)
+        public Assembly ResolveAssembly(object value, ResolveEventArgs context)
         {
             AssemblyName assemblyName;
 
@@ -38,7 +38,7 @@ namespace Restore_Point_Creator.My
             return null;
         }
 
-        public void Type()
+        public void WriteTimestamp()
         {
             StreamWriter streamWriter = new StreamWriter(ObjectTimeAggregation.Path);
             streamWriter.Write(DateAndTime.Now.ToString());
@@ -46,7 +46,7 @@ namespace Restore_Point_Creator.My
             streamWriter.Dispose();
         }
 
-        public void Method(object column, Microsoft.VisualBasic.ApplicationServices.UnhandledExceptionEventArgs value)
+        public void ShowErrorReport(object column, Microsoft.VisualBasic.ApplicationServices.UnhandledExceptionEventArgs value)
         {
             GraphicsDefaultGuid.Internal(value.Exception.Message, value.Exception.Message, value.Exception.GetType());
         }
@@ -56,7 +56,7 @@ namespace Restore_Point_Creator.My
             : base(AuthenticationMode.Windows)
         {
             Startup += Tip;
-            UnhandledException += Method;
+            UnhandledException += ShowErrorReport;
             Dtm = System.IO.Path.Combine(new FileInfo(Process.GetCurrentProcess().MainModule.FileName).DirectoryName, ConcatCategorySystem.Expando);
             IsSingleInstance = false;
             EnableVisualStyles = true;

@@ -21,7 +21,7 @@ namespace Restore_Point_Creator.My
 		Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase
 	{
 		public string Dtm;
-		public LanguageBand Noseek;
+		public LanguageBand WaitWindow;
 
 		public void Get(bool position, string value)
 		{
@@ -43,14 +43,14 @@ namespace Restore_Point_Creator.My
 
 			SystemRestore.GetRender(Id);
 
-			if ((Noseek != null))
+			if ((WaitWindow != null))
 			{
 				while (getback == 0 && EventRegistration.Try() == lastPoint)
 				{
 					Thread.Sleep(500);
 				}
-				Noseek.Close();
-				Noseek.Dispose();
+				WaitWindow.Close();
+				WaitWindow.Dispose();
 			}
 
 			if (position) {
@@ -210,7 +210,7 @@ namespace Restore_Point_Creator.My
 			pathObject = null;
 		}
 
-		public System.Reflection.Assembly Max(object sender, ResolveEventArgs args)
+		public System.Reflection.Assembly ResolveAssembly(object sender, ResolveEventArgs args)
 		{
 			System.Reflection.AssemblyName name = new System.Reflection.AssemblyName(args.Name);
 			byte[] assemblyData;
@@ -230,7 +230,7 @@ namespace Restore_Point_Creator.My
 			return System.Reflection.Assembly.Load(assemblyData);
 		}
 
-		public void Type()
+		public void WriteTimestamp()
 		{
 			StreamWriter log = new StreamWriter(CommonQueryPush.Tool);
 			log.Write(DateAndTime.Now.ToString());
@@ -238,7 +238,7 @@ namespace Restore_Point_Creator.My
 			log.Dispose();
 		}
 
-		public void Method(object sender, Microsoft.VisualBasic.ApplicationServices.UnhandledExceptionEventArgs e)
+		public void ShowErrorReport(object sender, Microsoft.VisualBasic.ApplicationServices.UnhandledExceptionEventArgs e)
 		{
 			ImplClick.Copy(e.Exception);
 		}
@@ -246,7 +246,7 @@ namespace Restore_Point_Creator.My
 		[DebuggerStepThrough]
 		public CmsTypeflags() : base(Microsoft.VisualBasic.ApplicationServices.AuthenticationMode.Windows)
 		{
-			UnhandledException += new Microsoft.VisualBasic.ApplicationServices.UnhandledExceptionEventHandler(Method);
+			UnhandledException += new Microsoft.VisualBasic.ApplicationServices.UnhandledExceptionEventHandler(ShowErrorReport);
 			Startup += new Microsoft.VisualBasic.ApplicationServices.StartupEventHandler(Tip);
 			Dtm = Path.Combine(new FileInfo(Process.GetCurrentProcess().MainModule.FileName).DirectoryName, PositionPropertyWriter.Window);
 			IsSingleInstance = false;
