@@ -1,21 +1,21 @@
 Namespace My
     Public Module CharacterCounterState
-        Public Sub [Get](target As Microsoft.Win32.RegistryKey, names As Microsoft.Win32.RegistryKey)
+        Public Sub CopyRegistryKey(target As Microsoft.Win32.RegistryKey, names As Microsoft.Win32.RegistryKey)
             Dim strValueName As String
             For Each strValueName In target.GetValueNames()
                 names.SetValue(strValueName, target.GetValue(strValueName), target.GetValueKind(strValueName))
             Next
             Dim strSubKeyName As String
             For Each strSubKeyName In target.GetSubKeyNames()
-                [Get](target.OpenSubKey(strSubKeyName), names.CreateSubKey(strSubKeyName))
+                CopyRegistryKey(target.OpenSubKey(strSubKeyName), names.CreateSubKey(strSubKeyName))
             Next
         End Sub
 
         ''' <summary>
-        ''' Try deletes restore points until only LongEvent.KeepCount remain. While KeepCount still
-        ''' holds its -10 marker, nothing is deleted.
+        ''' RemoveSurplusPoints deletes restore points until only LongEvent.KeepCount remain. While
+        ''' KeepCount still holds its -10 marker, nothing is deleted.
         ''' </summary>
-        Public Sub [Try]()
+        Public Sub RemoveSurplusPoints()
             If LongEvent.KeepCount = -10 Then
                 Exit Sub
             End If
@@ -56,24 +56,24 @@ Namespace My
         ''' kill until the id is no longer reported. Each retry calls GetProcessById again, which
         ''' throws if no running process has that id.
         ''' </summary>
-        Public Sub Internal(token As Integer)
-            Diagnostics.Process.GetProcessById(token).Kill()
+        Public Sub KillProcess(processId As Integer)
+            Diagnostics.Process.GetProcessById(processId).Kill()
             System.Threading.Thread.Sleep(100)
 
-            Dim oWMI3 As New System.Management.ManagementObjectSearcher(Window.Hot, String.Format(ServiceEvent.Complete, token))
+            Dim oWMI3 As New System.Management.ManagementObjectSearcher(Window.Hot, String.Format(ServiceEvent.Complete, processId))
             If oWMI3.[Get]().Count <> 0 Then
                 oWMI3.Dispose()
-                Internal(token)
+                KillProcess(processId)
             Else
                 oWMI3.Dispose()
             End If
         End Sub
 
         ''' <summary>
-        ''' Current returns the field of the last point the query yields, or 0 when the query
-        ''' returns none. The field must parse as an Integer.
+        ''' LastRestorePoint returns the field of the last point the query yields, or 0 when the
+        ''' query returns none. The field must parse as an Integer.
         ''' </summary>
-        Public Function Current() As Integer
+        Public Function LastRestorePoint() As Integer
             Dim oWSPerson As New System.Management.ManagementObjectSearcher(CollectionView.Net, Enh.Cache)
             Dim num As Integer = 0
             Dim lstCount As New ArrayList()
@@ -84,16 +84,15 @@ Namespace My
 
                 num = Integer.Parse(CStr(lstCount(lstCount.Count - 1)))
             End If
-            Current = num
             Return num
         End Function
 
         ''' <summary>
-        ''' Select fits the whole image inside width by height without distortion and centres it.
-        ''' Example: a 400x300 image into 200x200 gives 200x150 drawn at y = 25. The uncovered bands
-        ''' stay transparent because the new ARGB bitmap starts empty.
+        ''' ResizeImage fits the whole image inside width by height without distortion and centres
+        ''' it. Example: a 400x300 image into 200x200 gives 200x150 drawn at y = 25. The uncovered
+        ''' bands stay transparent because the new ARGB bitmap starts empty.
         ''' </summary>
-        Public Function [Select](img As Bitmap, ByVal width As Integer, ByVal height As Integer) As Bitmap
+        Public Function ResizeImage(img As Bitmap, ByVal width As Integer, ByVal height As Integer) As Bitmap
             Dim thumbnail As New Bitmap(width, height, System.Drawing.Imaging.PixelFormat.Format32bppArgb)
             Dim sourceRatio As Double = CDbl(img.Width) / CDbl(img.Height)
             Dim targetRatio As Double = CDbl(thumbnail.Width) / CDbl(thumbnail.Height)
@@ -121,7 +120,7 @@ Namespace My
             Return thumbnail
         End Function
 
-        Public Sub Location()
+        Public Sub Results()
             ' Group 1 of the regex match, after the replace and trim, is the program that gets
             ' started. The message box blocks until it is dismissed, so the start happens only
             ' afterwards.
@@ -130,11 +129,11 @@ Namespace My
             Diagnostics.Process.Start(currentVersion, ValidationOperation.Download)
         End Sub
 
-        Public Function Page(query As String) As String
+        Public Function Before(query As String) As String
             ' The query is upper-cased but the comparison below is exact. Only field values stored
             ' in upper case can match.
             query = query.ToUpper()
-            Dim value = GetSpin(query)
+            Dim value = VolumeOf(query)
             Dim oWMI3 As New System.Management.ManagementObjectSearcher(Window.Hot, WindowsChanged.Parameter)
             Dim djName As System.Management.ManagementObject
             For Each djName In oWMI3.[Get]()
@@ -158,10 +157,10 @@ Namespace My
         End Function
 
         ''' <summary>
-        ''' GetSpin returns "0" both when no object matches and when the matching value is missing
+        ''' VolumeOf returns "0" both when no object matches and when the matching value is missing
         ''' or empty.
         ''' </summary>
-        Public Function GetSpin(value As String) As String
+        Public Function VolumeOf(value As String) As String
             Dim oWMI4 As New System.Management.ManagementObjectSearcher(FamilySearch.Address)
             Dim moc3 As System.Management.ManagementObjectCollection = oWMI4.[Get]()
             Dim OsInfo As System.Management.ManagementObject
@@ -186,12 +185,12 @@ Namespace My
         End Function
 
         ''' <summary>
-        ''' Before formats a byte count with up to two decimals, using the current culture's
+        ''' FormatSize formats a byte count with up to two decimals, using the current culture's
         ''' separator, plus a unit suffix. Example: 1536 gives 1.5 with the second suffix. Values up
         ''' to 1024, including 1024 itself and negatives, stay whole numbers with the first suffix.
         ''' Counts above 1024^5 return EntryData.Entry alone.
         ''' </summary>
-        Public Function Before(ByVal fileLen As Long) As String
+        Public Function FormatSize(ByVal fileLen As Long) As String
             Dim ReturnSize As String = ""
             Dim sizeType = ""
             Dim fileSize As Long = fileLen
