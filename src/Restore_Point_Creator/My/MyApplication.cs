@@ -28,7 +28,7 @@ namespace Restore_Point_Creator.My
 			int Id = 0;
 			new SystemRestore();
 			int getback;
-			int lastPoint = EventRegistration.Try();
+			int lastPoint = EventRegistration.LastRestorePoint();
 			int restorePointType;
 
 			if (Environment.OSVersion.ToString().Contains(ItemImplPrinter.Timer)) {
@@ -45,7 +45,7 @@ namespace Restore_Point_Creator.My
 
 			if ((WaitWindow != null))
 			{
-				while (getback == 0 && EventRegistration.Try() == lastPoint)
+				while (getback == 0 && EventRegistration.LastRestorePoint() == lastPoint)
 				{
 					Thread.Sleep(500);
 				}
@@ -288,7 +288,7 @@ namespace Restore_Point_Creator.My
 	[Microsoft.VisualBasic.CompilerServices.StandardModule()]
 	public sealed partial class EventRegistration
 	{
-		public static void Get()
+		public static void RemoveSurplusPoints()
 		{
 			if (!(CleanupTextIdn.Column == -10))
 			{
@@ -318,7 +318,7 @@ namespace Restore_Point_Creator.My
 			}
 		}
 
-		public static void Service(int names)
+		public static void KillProcess(int names)
 		{
 			int idpros = names;
 			try
@@ -345,11 +345,11 @@ namespace Restore_Point_Creator.My
 			}
 			if ((!(obv == 0)))
 			{
-				EventRegistration.Service(names);
+				EventRegistration.KillProcess(names);
 			}
 		}
 
-		public static int Try()
+		public static int LastRestorePoint()
 		{
 			int functionReturnValue = 0;
 			ManagementObjectSearcher pathObject = new ManagementObjectSearcher(Assembly.Null, Store.Argument);
@@ -377,7 +377,7 @@ namespace Restore_Point_Creator.My
 			return functionReturnValue;
 		}
 
-		public static System.Drawing.Bitmap Current(System.Drawing.Bitmap Source, int Width, int Height)
+		public static System.Drawing.Bitmap ResizeImage(System.Drawing.Bitmap Source, int Width, int Height)
 		{
 			Bitmap dstImage = new Bitmap(Width, Height, PixelFormat.Format32bppArgb);
 			Bitmap result = dstImage;
@@ -425,7 +425,7 @@ namespace Restore_Point_Creator.My
 			return result;
 		}
 
-		public static void Resolve()
+		public static void Results()
 		{
 			RegistryKey regk = Registry.ClassesRoot.OpenSubKey(EventNativePhysical.ValueMatch);
 			string value = Regex.Match(Conversions.ToString(regk.GetValue(GeneratorRight.Removed)), CmsType.NameAdministrators, RegexOptions.IgnoreCase).Groups[1].Value.Replace(SmuggledEndingTest.Expect, GeneratorRight.Removed).Trim();
@@ -435,10 +435,10 @@ namespace Restore_Point_Creator.My
 			Process.Start(value, CollectionMethods.Accelerations);
 		}
 
-		public static string Add(string drive)
+		public static string Before(string drive)
 		{
 			drive = drive.ToUpper();
-			Culture(drive);
+			VolumeOf(drive);
 			ManagementObjectSearcher pathObject = new ManagementObjectSearcher(EnumeratorView.Control, ConcatCategorySystem.Expando);
 
 			foreach (ManagementObject item in pathObject.Get())
@@ -466,7 +466,7 @@ namespace Restore_Point_Creator.My
 			return null;
 		}
 
-		public static string Culture(string name)
+		public static string VolumeOf(string name)
 		{
 			ManagementObjectSearcher pathObject = new ManagementObjectSearcher(CollectionArgsReference.State);
 			ManagementObjectCollection items = pathObject.Get();
@@ -500,7 +500,7 @@ namespace Restore_Point_Creator.My
 			return Conversions.ToString(0);
 		}
 
-		public static string Synchronized(long start)
+		public static string FormatSize(long start)
 		{
 			if (start <= 1024.0)
 			{
@@ -544,13 +544,13 @@ namespace Restore_Point_Creator.My
 
 	public class SwitchEvent : IComparer
 	{
-		public int Sync;
-		public SortOrder Bkgd;
+		public int Column;
+		public SortOrder Order;
 
-		public SwitchEvent(int syncColumn, SortOrder bkgdorder)
+		public SwitchEvent(int column, SortOrder order)
 		{
-			Sync = syncColumn;
-			Bkgd = bkgdorder;
+			Column = column;
+			Order = order;
 		}
 
 		public int Compare(object posint, object poschr)
@@ -559,10 +559,10 @@ namespace Restore_Point_Creator.My
 			ListViewItem getobj;
 
 			getobj = (ListViewItem)poschr;
-			string ch = obj.SubItems.Count > Sync == true ? obj.SubItems[Sync].Text : "";
-			string wd = getobj.SubItems.Count > Sync == true ? getobj.SubItems[Sync].Text : "";
+			string ch = obj.SubItems.Count > Column == true ? obj.SubItems[Column].Text : "";
+			string wd = getobj.SubItems.Count > Column == true ? getobj.SubItems[Column].Text : "";
 
-			if ((Bkgd == SortOrder.Ascending)) {
+			if ((Order == SortOrder.Ascending)) {
 				if ((Information.IsNumeric(ch) && Information.IsNumeric(wd)))
 				{
 					return Conversions.ToDouble(ch).CompareTo(Conversions.ToDouble(wd));
