@@ -11,8 +11,8 @@ Public Class TopStack
     Public Wait As Restore_Point_Creator.SystemRestorePointCreator.Functions.ComparerControlStage
 
     ''' <summary>
-    ''' Turns the size box into a byte count, formats the drive if HasShadowStorage says it must, applies the
-    ''' size, then refreshes the form.
+    ''' Turns the size box into a byte count, formats the drive if HasShadowStorage says it must,
+    ''' applies the size, then refreshes the form.
     ''' </summary>
     Sub SetSize()
         Dim bytes As Long = 0

@@ -7,8 +7,9 @@ Namespace My
 Public Module ServiceEvent
     ''' <summary>
     ''' Indexes here are even and are shared with no module in Functions/Texts.vb: 666 falls
-    ''' between that file's 652 and 714. A repeated index would make two names return the same text. Like the
-    ''' others, this field can be reassigned at run time, and every reader then sees the new text.
+    ''' between that file's 652 and 714. A repeated index would make two names return the same
+    ''' text. Like the others, this field can be reassigned at run time, and every reader then sees
+    ''' the new text.
     ''' </summary>
     Public Complete As String = AxlEventConfig.Get(666)
 End Module
