@@ -223,8 +223,8 @@ Namespace Restore_Point_Creator.SystemRestorePointCreator.Functions
 			' Example: 400x200 into 100x100 gives ratios 2 and 1, so the height becomes
 			' floor(0.5*100)=50 and StartY becomes 25. The image is centred, with the unused bands
 			' left transparent.
-			Dim AspectRatio As Double = CDbl(ImgToResize.Width) / CDbl(ImgToResize.Height)
-			Dim nBmpRatio As Double = CDbl(nBmp.Width) / CDbl(nBmp.Height)
+			Dim AspectRatio As Double = ImgToResize.Width / ImgToResize.Height
+			Dim nBmpRatio As Double = nBmp.Width / nBmp.Height
 			Dim StartX As Integer = 0
 			Dim StartY As Integer = 0
 			Dim ActualWidth As Integer = nBmp.Width
